@@ -1,0 +1,58 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmAlretor
+#Region "Code généré par le Concepteur Windows Form "
+	Inherits System.Windows.Forms.Form
+
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		'Cet appel est requis par le Concepteur Windows Form.
+		InitializeComponent()
+	End Sub
+	'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing AndAlso components IsNot Nothing Then
+			components.Dispose()
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
+	'Requise par le Concepteur Windows Form
+	Private components As System.ComponentModel.IContainer
+	Public WithEvents _TlbPrincipal_Quitter As System.Windows.Forms.ToolStripButton
+	Public WithEvents TlbPrincipal As System.Windows.Forms.ToolStrip
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Me.TlbPrincipal = New System.Windows.Forms.ToolStrip()
+		Me._TlbPrincipal_Quitter = New System.Windows.Forms.ToolStripButton()
+		Me.TlbPrincipal.SuspendLayout()
+		Me.SuspendLayout()
+		'
+		'TlbPrincipal
+		'
+		Me.TlbPrincipal.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Quitter})
+		Me.TlbPrincipal.Location = New System.Drawing.Point(0, 0)
+		Me.TlbPrincipal.Name = "TlbPrincipal"
+		Me.TlbPrincipal.Size = New System.Drawing.Size(640, 54)
+		Me.TlbPrincipal.TabIndex = 0
+		'
+		'_TlbPrincipal_Quitter
+		'
+		Me._TlbPrincipal_Quitter.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+		Me._TlbPrincipal_Quitter.Name = "_TlbPrincipal_Quitter"
+		Me._TlbPrincipal_Quitter.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+		'
+		'FrmAlretor
+		'
+		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.ClientSize = New System.Drawing.Size(640, 120)
+		Me.Controls.Add(Me.TlbPrincipal)
+		Me.Name = "FrmAlretor"
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+		Me.Text = "Alretor"
+		Me.TlbPrincipal.ResumeLayout(False)
+		Me.TlbPrincipal.PerformLayout()
+		Me.ResumeLayout(False)
+		Me.PerformLayout()
+	End Sub
+#End Region
+End Class

@@ -1,0 +1,15 @@
+Option Strict Off
+Option Explicit On
+''' <summary>The main window: its tool bar opens the program's screens.</summary>
+Friend Class FrmAlretor
+	Inherits System.Windows.Forms.Form
+
+	Private Sub FrmAlretor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Me.Icon = Obj_Res_AlreTor.LireResIcone(10)
+		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 1, New Short() {0}, New Short() {27}, New Short() {22})
+	End Sub
+
+	Private Sub TlbPrincipal_Quitter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Quitter.Click
+		Me.Close()
+	End Sub
+End Class
