@@ -108,7 +108,7 @@ Module Declarations
 	''' <summary>Reads the rights and the e-mail of a user; an unknown user gets empty values.</summary>
 	Public Sub LectureUtilisateur(ByVal Utilisateur As String)
 		Dim DSUtil As DataSet
-		OuvrirDataSet("select droits, email from utilisateurs where lower(login)=lower(" & FcStr(Utilisateur) & ")", DSUtil)
+		OuvrirDataSet("select droits, email from utilisateurs where lower(login)=lower(@p0)", DSUtil, Utilisateur)
 		If DSUtil.Tables(0).Rows.Count = 0 Then
 			DroitsUtilisateur = ""
 			vgEmailUtil = ""
@@ -123,18 +123,25 @@ Module Declarations
 		Return vgTransaction IsNot Nothing AndAlso vgTransaction.Connection IsNot Nothing
 	End Function
 
-	Public Sub OuvrirDataSet(ByVal SQL As String, ByRef DS As DataSet)
+	''' <summary>The command of a statement, inside vgTransaction while it is open; Valeurs are bound to @p0, @p1, ...</summary>
+	Private Function Commande(ByVal SQL As String, ByVal Valeurs() As Object) As NpgsqlCommand
+		Commande = New NpgsqlCommand(SQL, vgConnexion)
+		If TransactionOuverte() Then Commande.Transaction = vgTransaction
+		For i As Integer = 0 To Valeurs.Length - 1
+			Commande.Parameters.AddWithValue("p" & i, If(Valeurs(i), DBNull.Value))
+		Next
+	End Function
+
+	Public Sub OuvrirDataSet(ByVal SQL As String, ByRef DS As DataSet, ByVal ParamArray Valeurs() As Object)
 		DS = New DataSet
-		Using Adapt As New NpgsqlDataAdapter(SQL, vgConnexion)
-			If TransactionOuverte() Then Adapt.SelectCommand.Transaction = vgTransaction
+		Using Adapt As New NpgsqlDataAdapter(Commande(SQL, Valeurs))
 			Adapt.Fill(DS)
 		End Using
 	End Sub
 
 	''' <summary>Runs a statement; its error goes through to the caller's Try.</summary>
-	Public Function ExecuteSQL(ByVal SQL As String) As Integer
-		Using Cmd As New NpgsqlCommand(SQL, vgConnexion)
-			If TransactionOuverte() Then Cmd.Transaction = vgTransaction
+	Public Function ExecuteSQL(ByVal SQL As String, ByVal ParamArray Valeurs() As Object) As Integer
+		Using Cmd As NpgsqlCommand = Commande(SQL, Valeurs)
 			Return Cmd.ExecuteNonQuery()
 		End Using
 	End Function

@@ -10,7 +10,7 @@ Public Class TestsDemarrage
 		Assert.Equal(1S, vgGestCB)
 
 		ExecuteSQL("delete from utilisateurs where login='tdemarrage'")
-		ExecuteSQL("insert into utilisateurs values('tdemarrage','001','t@exemple.org')")
+		ExecuteSQL("insert into utilisateurs values(@p0,@p1,@p2)", "tdemarrage", "001", "t@exemple.org")
 		LectureUtilisateur("TDemarrage")
 		Assert.Equal("001", DroitsUtilisateur)
 		Assert.Equal("t@exemple.org", vgEmailUtil)
