@@ -50,6 +50,7 @@ Module Declarations
 	'=== Configuration et utilisateur ===
 	Public vgGestCB As Short
 	Public vgEmailUtil As String = ""
+	Public vgUtilisateur As String = ""
 	Public DroitsUtilisateur As String = ""
 	Public RepertoireApplication As String = ""
 
@@ -107,6 +108,7 @@ Module Declarations
 
 	''' <summary>Reads the rights and the e-mail of a user; an unknown user gets empty values.</summary>
 	Public Sub LectureUtilisateur(ByVal Utilisateur As String)
+		vgUtilisateur = Utilisateur
 		Dim DSUtil As DataSet
 		OuvrirDataSet("select droits, email from utilisateurs where lower(login)=lower(@p0)", DSUtil, Utilisateur)
 		If DSUtil.Tables(0).Rows.Count = 0 Then

@@ -1,7 +1,7 @@
 Public Class FrmRelance
     Private Sub FrmRelance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = LireChaine(111)
-        Call Obj_Res_AlreTor.InitToolStrip(TlbRelances, 7, {0, 2, 4, 6}, {30, 33, 25, 27}, {75, 338, 20, 22})
+        Call Obj_Res_AlreTor.InitToolStrip(TlbRelances, 7, {0, 2, 4, 6}, {30, 33, 25, 27}, {75, 338, 8000, 22})
         LblPret0.Text = LireChaine(40)
         LblPret1.Text = LireChaine(329)
         LblPret2.Text = LireChaine(37)
