@@ -88,6 +88,7 @@ Partial Class FrmCreaRelance
 		Me.TxtRel6.Location = New System.Drawing.Point(116, 10)
 		Me.TxtRel6.Name = "TxtRel6"
 		Me.TxtRel6.ReadOnly = True
+		Me.TxtRel6.TabStop = False
 		Me.TxtRel6.Size = New System.Drawing.Size(130, 20)
 		Me.TxtRel6.TabIndex = 4
 		'
