@@ -6,7 +6,12 @@ Friend Class FrmAlretor
 
 	Private Sub FrmAlretor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Icon = Obj_Res_AlreTor.LireResIcone(10)
-		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 1, New Short() {0}, New Short() {27}, New Short() {22})
+		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 2, New Short() {0, 1}, New Short() {88, 27}, New Short() {79, 22})
+	End Sub
+
+	Private Sub TlbPrincipal_Parametres(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Parametres.Click
+		Dim MonForm As New FrmParametres()
+		MonForm.ShowDialog()
 	End Sub
 
 	Private Sub TlbPrincipal_Quitter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Quitter.Click
