@@ -212,7 +212,7 @@
 		'
 		'CmdVA0
 		'
-		Me.CmdVA0.Location = New System.Drawing.Point(423, 321)
+		Me.CmdVA0.Location = New System.Drawing.Point(423, 291)
 		Me.CmdVA0.Name = "CmdVA0"
 		Me.CmdVA0.Size = New System.Drawing.Size(49, 41)
 		Me.CmdVA0.TabIndex = 11
@@ -220,7 +220,7 @@
 		'
 		'CmdVA1
 		'
-		Me.CmdVA1.Location = New System.Drawing.Point(495, 321)
+		Me.CmdVA1.Location = New System.Drawing.Point(495, 291)
 		Me.CmdVA1.Name = "CmdVA1"
 		Me.CmdVA1.Size = New System.Drawing.Size(49, 41)
 		Me.CmdVA1.TabIndex = 12
