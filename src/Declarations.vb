@@ -55,6 +55,7 @@ Module Declarations
 
 	'=== Objets partagés ===
 	Public Obj_Res_AlreTor As ClsRes_AlreTor
+	Public ObjImpression As ClsImpression
 	Public Imprimante As Printing.PrintDocument
 
 	'=== Mise en page des étiquettes (PreparePapier) ===
@@ -73,6 +74,7 @@ Module Declarations
 		Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
 		RepertoireApplication = AppDomain.CurrentDomain.BaseDirectory
 		Obj_Res_AlreTor = New ClsRes_AlreTor
+		ObjImpression = New ClsImpression
 		Imprimante = New Printing.PrintDocument
 		Try
 			OuvrirConnexion()
@@ -264,5 +266,22 @@ Module Declarations
 		OuvrirDataSet("select incb from configuration", DSCB)
 		Return CStr(DSCB.Tables(0).Rows(0).Item(0) + 1)
 	End Function
+
+	'=== Impression ===
+	''' <summary>Hands ObjImpression what the loan slip shows of a loan: tables prets, lignes_prets (with the pieces' designations) and emprunteurs.</summary>
+	Public Sub PrepareExportImpressionPret(ByVal NumPret As String, ByVal IdElem As String)
+		Dim DSEtat As New DataSet
+		Dim DS As DataSet
+		OuvrirDataSet("select num_pr,id_projet,objet,comm,dcrea_bs,ddprdem,drprdem,etat from prets where num_pr=@p0", DS, NumPret)
+		DS.Tables(0).TableName = "prets"
+		DSEtat.Tables.Add(DS.Tables(0).Copy())
+		OuvrirDataSet("select nl_pr,lignes_prets.id_piece,des_piece,cbarres,etat,dd_pr_dem,dr_pr_dem,dd_pr_reel,dr_pr_reel,comdep from lignes_prets,pieces where lignes_prets.id_piece=pieces.id_piece and num_pr=@p0 order by nl_pr", DS, NumPret)
+		DS.Tables(0).TableName = "lignes_prets"
+		DSEtat.Tables.Add(DS.Tables(0).Copy())
+		OuvrirDataSet("select id_empr,des_elem,id_service,nom_resp,numtel,numport,email from emprunteurs where id_empr=@p0", DS, IdElem)
+		DS.Tables(0).TableName = "emprunteurs"
+		DSEtat.Tables.Add(DS.Tables(0).Copy())
+		ObjImpression.Donnees = DSEtat
+	End Sub
 
 End Module
