@@ -51,10 +51,11 @@ Public Class Etat
 
 	''' <summary>Writes a text from Y down, cut into lines at spaces to the zone's width, and moves Y below it.</summary>
 	Private Sub Ecrire(ByVal G As Graphics, ByVal Txt As String, ByVal Police As Font, ByVal Zone As RectangleF, ByRef Y As Single)
-		' Drawn at a point: Mono's printing loses text drawn into a layout rectangle.
+		' Drawn at a point: Mono's printing loses text drawn into a layout rectangle. It also draws
+		' the text further right and wider than MeasureString gives, hence three quarters of the width.
 		Dim Ligne As String = ""
 		For Each Mot As String In Txt.Split(" "c)
-			If Ligne <> "" AndAlso G.MeasureString(Ligne & " " & Mot, Police).Width > Zone.Width Then
+			If Ligne <> "" AndAlso G.MeasureString(Ligne & " " & Mot, Police).Width > Zone.Width * 0.75 Then
 				G.DrawString(Ligne, Police, Brushes.Black, Zone.Left, Y)
 				Y += Police.GetHeight(G)
 				Ligne = Mot
