@@ -239,6 +239,27 @@ Module Declarations
 		If Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
 	End Sub
 
+	''' <summary>
+	''' Fills a TextDropList: title, columns (headers "a;b;c" and widths) and the rows of
+	''' "select Colonnes from Table Condition order by Tri", NbCol values a row. With AvecVide an empty
+	''' row comes first (index 0, no value). The other flags are passed False by every caller and
+	''' change nothing.
+	''' </summary>
+	Public Sub RemplirObjTextDropList(ByVal Liste As TextDropList.TextDropList, ByVal Titre As String, ByVal Table As String, ByVal NbCol As Short, ByVal Entetes As String, ByVal Largeurs() As Integer, ByVal Colonnes As String, ByVal Condition As String, ByVal Tri As String, ByVal AvecVide As Boolean, ByVal ParamArray Options() As Boolean)
+		Dim DSListe As DataSet
+		OuvrirDataSet("select " & Colonnes & " from " & Table & " " & Condition & " order by " & Tri, DSListe)
+		Liste.Titre = Titre
+		Liste.DefinirColonnes(Split(Entetes, ";"), Largeurs)
+		Dim Valeurs(NbCol - 1) As String
+		If AvecVide Then Liste.AjouterLigne(CType(Valeurs.Clone(), String()))
+		For Each Ligne As DataRow In DSListe.Tables(0).Rows
+			For i As Integer = 0 To NbCol - 1
+				Valeurs(i) = AfficheStr(Ligne.Item(i))
+			Next
+			Liste.AjouterLigne(CType(Valeurs.Clone(), String()))
+		Next
+	End Sub
+
 	'=== Règles ===
 	Public Function TesterNumerique_TxtBox(ByVal Champ As TextBox) As Boolean
 		Return IsNumeric(Champ.Text)
@@ -263,6 +284,69 @@ Module Declarations
 		Dim DSCB As DataSet
 		OuvrirDataSet("select incb from configuration", DSCB)
 		Return CStr(DSCB.Tables(0).Rows(0).Item(0) + 1)
+	End Function
+
+	''' <summary>The next loan number: moves the counter configuration.inpret on by one and gives it (the callers do not move it).</summary>
+	Public Function ComposeNum() As String
+		Dim DSNum As DataSet
+		OuvrirDataSet("update configuration set inpret=inpret+1 returning inpret", DSNum)
+		Return CStr(DSNum.Tables(0).Rows(0).Item(0))
+	End Function
+
+	''' <summary>The loan's etat: 0 planned, 1 out, 2 returned, 3 closed.</summary>
+	Public Function LireEtatPret(ByVal NumPret As String) As Short
+		Dim DSPret As DataSet
+		OuvrirDataSet("select etat from prets where num_pr=@p0", DSPret, NumPret)
+		Return DSPret.Tables(0).Rows(0).Item(0)
+	End Function
+
+	''' <summary>
+	''' Whether a piece can go out now (vgDateDepMvt) until vgDateRetMvt: 1 free (in store and free
+	''' over the period, DispoSurPeriode), -1 out now (only a planned line can take it), 0 otherwise
+	''' (unknown, written off, or held over the period by another open loan).
+	''' </summary>
+	Public Function ControleDisponibilite(ByVal IdPiece As String) As Short
+		Dim DSPiece As DataSet
+		OuvrirDataSet("select etatsys from pieces where id_piece=@p0", DSPiece, IdPiece)
+		If DSPiece.Tables(0).Rows.Count = 0 Then Return 0
+		Select Case DSPiece.Tables(0).Rows(0).Item(0)
+			Case 1
+				Return -1
+			Case 0
+				Return If(DispoSurPeriode(IdPiece) = 1, 1, 0)
+		End Select
+		Return 0
+	End Function
+
+	''' <summary>
+	''' 1 when no planned or out line of another open loan than vgNumPret holds the piece over
+	''' vgDateDepMvt..vgDateRetMvt, else 0. A line out holds it from its real departure until its
+	''' planned return, or until today while it is late.
+	''' </summary>
+	Public Function DispoSurPeriode(ByVal IdPiece As String) As Short
+		Dim DSLignes As DataSet
+		OuvrirDataSet("select count(*) from lignes_prets l join prets p on p.num_pr=l.num_pr where l.id_piece=@p0 and l.num_pr<>@p1 and p.etat<2 and l.etat in (0,1)" &
+					  " and coalesce(l.dd_pr_reel,l.dd_pr_dem)<=@p3 and case when l.etat=1 then greatest(l.dr_pr_dem,current_date) else l.dr_pr_dem end>=@p2",
+					  DSLignes, IdPiece, vgNumPret, vgDateDepMvt.Date, vgDateRetMvt.Date)
+		Return If(DSLignes.Tables(0).Rows(0).Item(0) = 0, 1, 0)
+	End Function
+
+	''' <summary>
+	''' The checkout of one piece to borrower IdElem on loan vgNumPret, inside the caller's
+	''' transaction: the piece out (etatsys 1), a movement row (typemvt 1, IdEtat the state at
+	''' departure, the line's comments), the loan in state 1. The callers write the loan line.
+	''' </summary>
+	Public Sub SortirPieceMagAdr(ByVal IdPiece As String, ByVal DateSortie As Date, ByVal IdElem As String, ByVal IdEtat As String, ByVal ComDep As String, ByVal ComRet As String)
+		ExecuteSQL("update pieces set etatsys=1 where id_piece=@p0", IdPiece)
+		ExecuteSQL("insert into mvts_pieces values(@p0,@p1,@p2,0,@p3,@p4,1,@p5,@p6,@p7)", IdPiece, LireChaine(7000),
+				   DateSortie.Date + Now.TimeOfDay, Vide(IdElem), vgNumPret, Vide(IdEtat), Vide(ComDep), Vide(ComRet))
+		ExecuteSQL("update prets set etat=1 where num_pr=@p0", vgNumPret)
+	End Sub
+
+	''' <summary>Nothing (saved as null) for an empty text, as FcStr writes it.</summary>
+	Private Function Vide(ByVal Valeur As String) As String
+		If Valeur = "" Then Return Nothing
+		Return Valeur
 	End Function
 
 End Module
