@@ -290,7 +290,7 @@
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(574, 322)
+		Me.ClientSize = New System.Drawing.Size(574, 345)
 		Me.ControlBox = False
 		Me.Controls.Add(Me.TlbFonctions)
 		Me.Controls.Add(Me.CmdVA1)

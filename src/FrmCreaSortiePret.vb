@@ -26,6 +26,9 @@ Friend Class FrmCreaSortiePret
 
 	''' <summary>Both requested dates must be dates, the return not before the departure.</summary>
 	Private Function DatesValides() As Boolean
+		' A tool bar click leaves the focus in the field, so what was typed is completed here.
+		QuitteChampDate(TxtDateDepDem)
+		QuitteChampDate(TxtDateRetDem)
 		If Not IsDate(TxtDateDepDem.Text) Or Not IsDate(TxtDateRetDem.Text) Then
 			Obj_Res_AlreTor.Message(26, "")
 			Return False

@@ -17,7 +17,7 @@ Public Class TextDropList
 	Private WithEvents LstListe As New ListView
 	Private ReadOnly LblTitre As New Label
 	Private ReadOnly PnlListe As New Panel
-	Private ReadOnly Deroulant As New ToolStripDropDown
+	Private ReadOnly Deroulant As New ListeDeroulante
 	Private ReadOnly Lignes As New List(Of String())
 	Private vIndex As Integer = -1
 	Private LigneSurvolee As ListViewItem
@@ -178,12 +178,15 @@ Public Class TextDropList
 				Largeur += Colonne.Width
 			Next
 		End If
-		Dim HauteurLigne As Integer = Font.Height + 5
-		Dim NbVues As Integer = Math.Max(1, Math.Min(Lignes.Count, MaxDropDownLstVItems))
-		PnlListe.Size = New Size(Math.Max(Largeur, Width), LblTitre.Height + HauteurLigne * (NbVues + 1) + 6)
-		Deroulant.Items(0).Size = PnlListe.Size
-		Deroulant.Size = PnlListe.Size
+		PnlListe.Font = Font
+		LblTitre.Height = Font.Height + 4
+		Dimensionner(Largeur, Font.Height + 5, Font.Height + 8)
 		Deroulant.Show(Me, New Point(0, Height))
+		' The heights of a row and of the column headings are known once the list is shown.
+		If LstListe.Items.Count > 0 Then
+			Dim Ligne As Rectangle = LstListe.GetItemRect(0)
+			If Ligne.Height > 0 Then Dimensionner(Largeur, Ligne.Height, Ligne.Top)
+		End If
 		If vIndex >= 0 Then
 			LstListe.Items(vIndex).Selected = True
 			LstListe.Items(vIndex).Focused = True
@@ -191,6 +194,32 @@ Public Class TextDropList
 		End If
 		LstListe.Focus()
 	End Sub
+
+	''' <summary>Sizes the list for MaxDropDownLstVItems rows at most under the title and the headings.</summary>
+	Private Sub Dimensionner(ByVal Largeur As Integer, ByVal HauteurLigne As Integer, ByVal HauteurEntetes As Integer)
+		Dim NbVues As Integer = Math.Max(1, Math.Min(Lignes.Count, MaxDropDownLstVItems))
+		PnlListe.Size = New Size(Math.Max(Largeur, Width), LblTitre.Height + HauteurEntetes + HauteurLigne * NbVues + 4)
+		Deroulant.Items(0).Size = PnlListe.Size
+		Deroulant.Size = PnlListe.Size
+	End Sub
+
+	''' <summary>The drop-down, whose arrow keys move through the list's rows.</summary>
+	Private Class ListeDeroulante
+		Inherits ToolStripDropDown
+
+		Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+			Dim Liste As ListView = CType(CType(Items(0), ToolStripControlHost).Control.Controls(0), ListView)
+			If (keyData = Keys.Up Or keyData = Keys.Down) And Liste.Items.Count > 0 Then
+				Dim Ligne As Integer = If(Liste.FocusedItem Is Nothing, -1, Liste.FocusedItem.Index)
+				Ligne = Math.Max(0, Math.Min(Liste.Items.Count - 1, Ligne + If(keyData = Keys.Up, -1, 1)))
+				Liste.Items(Ligne).Selected = True
+				Liste.Items(Ligne).Focused = True
+				Liste.EnsureVisible(Ligne)
+				Return True
+			End If
+			Return MyBase.ProcessDialogKey(keyData)
+		End Function
+	End Class
 
 	Private Sub Choisir(ByVal Ligne As ListViewItem)
 		If Ligne Is Nothing Then Exit Sub
