@@ -8,7 +8,7 @@ export PGPASSWORD=alretor
 db=${ALRETOR_TEST_DB:-alretor_test}
 psql -h 127.0.0.1 -U alretor -d postgres -q -c "drop database if exists $db" -c "create database $db"
 psql -h 127.0.0.1 -U alretor -d "$db" -q -v ON_ERROR_STOP=1 -f src/Schema.sql
-dotnet build Alretor.slnx -nologo -v q
+dotnet build Alretor.slnx -nologo -v q -clp:ErrorsOnly
 sed -i "s/Database=[a-z_0-9]*/Database=$db/" tests/bin/Debug/net48/Alretor.Tests.dll.config
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 set +e
