@@ -239,6 +239,46 @@ Module Declarations
 		If Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
 	End Sub
 
+	'=== Étiquettes ===
+	''' <summary>
+	''' Takes the label layout of a model row (select * from mod_cb, hundredths of an inch) into the
+	''' layout globals, and readies Imprimante on the default printer with the model's paper (column 3:
+	''' 0 A5, 1 A4, 2 A3, 3 left as is) and orientation (column 4: 0 portrait). False, after its
+	''' message, when there is no printer or the model gives no label grid.
+	''' </summary>
+	Public Function PreparePapier(ByVal dsModel As DataSet) As Boolean
+		If dsModel.Tables(0).Rows.Count = 0 OrElse dsModel.Tables(0).Rows(0).Item(9) < 1 OrElse dsModel.Tables(0).Rows(0).Item(10) < 1 Then
+			Obj_Res_AlreTor.Message(9002, "")
+			Return False
+		End If
+		If Not Imprimante.PrinterSettings.IsValid Then
+			Obj_Res_AlreTor.Message(9001, "")
+			Return False
+		End If
+		With dsModel.Tables(0).Rows(0)
+			MargeGaucheChoisie = .Item(5)
+			MargeHauteChoisie = .Item(6)
+			LargeurEtiquette = .Item(7)
+			HauteurEtiquette = .Item(8)
+			NbColEtiq = .Item(9)
+			NbLignEtiq = .Item(10)
+			EspaceInterColonnes = .Item(11)
+			EspaceInterLignes = .Item(12)
+			If .Item(3) <> 3 Then
+				Dim NomPapier As String = Choose(.Item(3) + 1, "A5", "A4", "A3")
+				' The printer's list names its sizes; Mono gives them the kind Custom.
+				For Each Papier As Printing.PaperSize In Imprimante.PrinterSettings.PaperSizes
+					If Papier.PaperName = NomPapier OrElse Papier.Kind.ToString() = NomPapier Then
+						Imprimante.DefaultPageSettings.PaperSize = Papier
+						Exit For
+					End If
+				Next
+			End If
+			Imprimante.DefaultPageSettings.Landscape = (.Item(4) <> 0)
+		End With
+		Return True
+	End Function
+
 	'=== Règles ===
 	Public Function TesterNumerique_TxtBox(ByVal Champ As TextBox) As Boolean
 		Return IsNumeric(Champ.Text)
