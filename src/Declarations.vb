@@ -243,8 +243,9 @@ Module Declarations
 	''' <summary>
 	''' Takes the label layout of a model row (select * from mod_cb, hundredths of an inch) into the
 	''' layout globals, and readies Imprimante on the default printer with the model's paper (column 3:
-	''' 0 A5, 1 A4, 2 A3, 3 left as is) and orientation (column 4: 0 portrait). False, after its
-	''' message, when there is no printer or the model gives no label grid.
+	''' 0 A5, 1 A4, 2 A3, 3 left as is), orientation (column 4: 0 portrait) and a controller that
+	''' prints the labels' texts in place under Mono (ImpressionParImage). False, after its message,
+	''' when there is no printer or the model gives no label grid.
 	''' </summary>
 	Public Function PreparePapier(ByVal dsModel As DataSet) As Boolean
 		If dsModel.Tables(0).Rows.Count = 0 OrElse dsModel.Tables(0).Rows(0).Item(9) < 1 OrElse dsModel.Tables(0).Rows(0).Item(10) < 1 Then
@@ -276,6 +277,7 @@ Module Declarations
 			End If
 			Imprimante.DefaultPageSettings.Landscape = (.Item(4) <> 0)
 		End With
+		Imprimante.PrintController = New ImpressionParImage
 		Return True
 	End Function
 
