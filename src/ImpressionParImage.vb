@@ -15,6 +15,7 @@ Friend Class ImpressionParImage
 	Private Page As Bitmap
 	Private GraphiquePage As Graphics
 	Private GraphiqueImprimante As Graphics
+	Private Taille As Size
 
 	Public Overrides Sub OnStartPrint(ByVal Document As PrintDocument, ByVal e As PrintEventArgs)
 		Imprimeur.OnStartPrint(Document, e)
@@ -22,7 +23,10 @@ Friend Class ImpressionParImage
 
 	Public Overrides Function OnStartPage(ByVal Document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
 		GraphiqueImprimante = Imprimeur.OnStartPage(Document, e)
-		Page = New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3)
+		' Mono gives a landscape page the bounds of the portrait one.
+		Taille = e.PageBounds.Size
+		If e.PageSettings.Landscape AndAlso Taille.Width < Taille.Height Then Taille = New Size(Taille.Height, Taille.Width)
+		Page = New Bitmap(Taille.Width * 3, Taille.Height * 3)
 		Page.SetResolution(300, 300)
 		GraphiquePage = Graphics.FromImage(Page)
 		GraphiquePage.Clear(Color.White)
@@ -32,7 +36,7 @@ Friend Class ImpressionParImage
 
 	Public Overrides Sub OnEndPage(ByVal Document As PrintDocument, ByVal e As PrintPageEventArgs)
 		GraphiquePage.Dispose()
-		GraphiqueImprimante.DrawImage(Page, New Rectangle(0, 0, e.PageBounds.Width, e.PageBounds.Height))
+		GraphiqueImprimante.DrawImage(Page, New Rectangle(New Point(0, 0), Taille))
 		Page.Dispose()
 		Imprimeur.OnEndPage(Document, e)
 	End Sub
