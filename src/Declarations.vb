@@ -40,7 +40,7 @@ Module Declarations
 	Public vgIdAdresse As String = ""
 
 	'=== Impression des grilles et menus contextuels ===
-	Public vgC1FGPrGrid As Object
+	Public vgC1FGPrGrid As C1.Win.C1FlexGrid.C1FlexGrid
 	Public vgTitrePrGrid As String = ""
 	Public vgMenuPiece As ContextMenuStrip
 	Public vgMenuPret As ContextMenuStrip
@@ -74,6 +74,7 @@ Module Declarations
 		RepertoireApplication = AppDomain.CurrentDomain.BaseDirectory
 		Obj_Res_AlreTor = New ClsRes_AlreTor
 		Imprimante = New Printing.PrintDocument
+		CreerMenusContextuels()
 		Try
 			OuvrirConnexion()
 		Catch ex As Exception
@@ -237,6 +238,72 @@ Module Declarations
 			Cbo.Items.Add(Ligne.Item(0))
 		Next
 		If Cbo.Items.Count > 0 Then Cbo.SelectedIndex = 0
+	End Sub
+
+	''' <summary>
+	''' Readies a list grid: the cursor row shown across the row, no editing in place. Mode 1 (lists
+	''' kept in the order they are read, whose rows the forms find again by index) turns sorting by a
+	''' header click off; mode 2 keeps what the form's designer set.
+	''' </summary>
+	Public Sub Init_C1FG(ByVal Grille As C1.Win.C1FlexGrid.C1FlexGrid, ByVal Mode As Short)
+		Grille.SelectionMode = C1.Win.C1FlexGrid.SelectionModeEnum.Row
+		Grille.AllowEditing = False
+		If Mode = 1 Then Grille.AllowSorting = C1.Win.C1FlexGrid.AllowSortingEnum.None
+	End Sub
+
+	''' <summary>
+	''' Fills a grid from the first table of DS: the grid keeps its rows above LigneDebut, then one row
+	''' per record, whose grid columns ColDebut.. ColDebut + NbCols - 1 take the record's columns
+	''' Colonnes(i) as Types(i): "T" text, "D" short date, "N" number. AutoTaille sizes the columns.
+	''' </summary>
+	Public Sub RemplirC1FG_DS(ByVal Grille As C1.Win.C1FlexGrid.C1FlexGrid, ByVal DS As DataSet, ByVal LigneDebut As Integer, ByVal ColDebut As Integer, ByVal NbCols As Integer, ByVal Colonnes() As Short, ByVal Types() As Char, ByVal AutoTaille As Boolean)
+		Grille.Redraw = False
+		Grille.Rows.Count = LigneDebut
+		For Each Enreg As DataRow In DS.Tables(0).Rows
+			Grille.Rows.Count = Grille.Rows.Count + 1
+			For i As Integer = 0 To NbCols - 1
+				Dim Valeur As Object = Enreg.Item(Colonnes(i))
+				Select Case Types(i)
+					Case "D"c : Grille(Grille.Rows.Count - 1, ColDebut + i) = AfficheDate(0, Valeur)
+					Case "N"c : Grille(Grille.Rows.Count - 1, ColDebut + i) = If(IsDBNull(Valeur), "", Valeur)
+					Case Else : Grille(Grille.Rows.Count - 1, ColDebut + i) = AfficheStr(Valeur)
+				End Select
+			Next
+		Next
+		If Grille.Row < LigneDebut AndAlso Grille.Rows.Count > LigneDebut Then Grille.Row = LigneDebut
+		Grille.Redraw = True
+		If AutoTaille Then Grille.AutoSizeCols()
+	End Sub
+
+	'=== Menus contextuels des grilles ===
+	''' <summary>
+	''' Creates the shared context menus that the forms attach on a right click in a grid, after setting
+	''' vgIdPiece_Info, vgPret_Info or vgIdElem_Info, vgC1FGPrGrid and vgTitrePrGrid. Each menu opens the
+	''' information screen of what was chosen and prints the grid under its title.
+	''' </summary>
+	Public Sub CreerMenusContextuels()
+		vgMenuPiece = New ContextMenuStrip
+		vgMenuPret = New ContextMenuStrip
+		vgMenuPretComplet = New ContextMenuStrip
+		vgMenuEquipement = New ContextMenuStrip
+		' The information screens: the loan's here. The piece's (FrmInformationPiece, vgIdPiece_Info,
+		' into vgMenuPiece) and the borrower's (FrmInformationEmprunteur, vgIdElem_Info, into
+		' vgMenuEquipement and vgMenuPretComplet) are added here by the issue that brings them.
+		vgMenuPret.Items.Add(LireChaine(4000), Nothing, AddressOf MenuInfoPret)
+		vgMenuPretComplet.Items.Add(LireChaine(4000), Nothing, AddressOf MenuInfoPret)
+		For Each Menu As ContextMenuStrip In New ContextMenuStrip() {vgMenuPiece, vgMenuPret, vgMenuPretComplet, vgMenuEquipement}
+			Menu.Items.Add(LireChaine(21), Nothing, AddressOf MenuImprimerGrille)
+		Next
+	End Sub
+
+	Private Sub MenuInfoPret(ByVal sender As Object, ByVal e As EventArgs)
+		Using F As New FrmInfoPret
+			F.ShowDialog()
+		End Using
+	End Sub
+
+	Private Sub MenuImprimerGrille(ByVal sender As Object, ByVal e As EventArgs)
+		vgC1FGPrGrid.Imprimer(vgTitrePrGrid)
 	End Sub
 
 	'=== Règles ===
