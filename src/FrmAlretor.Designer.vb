@@ -17,10 +17,12 @@ Partial Class FrmAlretor
 	End Sub
 	'Requise par le Concepteur Windows Form
 	Private components As System.ComponentModel.IContainer
+	Public WithEvents _TlbPrincipal_Planning As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_Quitter As System.Windows.Forms.ToolStripButton
 	Public WithEvents TlbPrincipal As System.Windows.Forms.ToolStrip
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.TlbPrincipal = New System.Windows.Forms.ToolStrip()
+		Me._TlbPrincipal_Planning = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_Quitter = New System.Windows.Forms.ToolStripButton()
 		Me.TlbPrincipal.SuspendLayout()
 		Me.SuspendLayout()
@@ -28,11 +30,17 @@ Partial Class FrmAlretor
 		'TlbPrincipal
 		'
 		Me.TlbPrincipal.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Quitter})
+		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Planning, Me._TlbPrincipal_Quitter})
 		Me.TlbPrincipal.Location = New System.Drawing.Point(0, 0)
 		Me.TlbPrincipal.Name = "TlbPrincipal"
 		Me.TlbPrincipal.Size = New System.Drawing.Size(640, 54)
 		Me.TlbPrincipal.TabIndex = 0
+		'
+		'_TlbPrincipal_Planning
+		'
+		Me._TlbPrincipal_Planning.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+		Me._TlbPrincipal_Planning.Name = "_TlbPrincipal_Planning"
+		Me._TlbPrincipal_Planning.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
 		'
 		'_TlbPrincipal_Quitter
 		'

@@ -6,7 +6,14 @@ Friend Class FrmAlretor
 
 	Private Sub FrmAlretor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Icon = Obj_Res_AlreTor.LireResIcone(10)
-		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 1, New Short() {0}, New Short() {27}, New Short() {22})
+		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 2, New Short() {0, 1}, New Short() {35, 27}, New Short() {373, 22})
+	End Sub
+
+	Private Sub TlbPrincipal_Planning_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Planning.Click
+		Dim PlanningFrm As New frmPlanning
+		PlanningFrm.Prechargement()
+		DoubleClicPlageDate(PlanningFrm.TxtDate0, PlanningFrm.TxtDate1)
+		PlanningFrm.Show()
 	End Sub
 
 	Private Sub TlbPrincipal_Quitter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Quitter.Click

@@ -344,7 +344,7 @@ Friend Class frmPlanning
         Me.C1FGPrets.AutoSizeCols()
         'Appel de mettre à jour lignes prets
         If Me.C1FGPrets.Rows.Count > 2 Then
-            Me.C1FGPrets.Row = 1
+            Me.C1FGPrets.Row = 2
             RemplirLignesPret()
         Else
             Me.C1FGLignes.Rows.Count = 1

@@ -536,7 +536,7 @@ Public Class C1FlexGrid
 
 	''' <summary>
 	''' Prints the grid's rows under Titre on the default printer, the header rows at the top of
-	''' each page, the columns narrowed together to the page width when they are wider.
+	''' each page; when the columns are wider than the page, font and images are made smaller.
 	''' </summary>
 	Public Sub Imprimer(ByVal Titre As String)
 		Dim Doc As New PrintDocument
@@ -544,44 +544,68 @@ Public Class C1FlexGrid
 		Dim Suivante As Integer = _Rows.Fixed
 		AddHandler Doc.PrintPage,
 			Sub(s As Object, e As PrintPageEventArgs)
-				Dim g As Graphics = e.Graphics
+				' The page is drawn on a bitmap of two pixels per hundredth of an inch, then printed.
 				Dim Zone As Rectangle = e.MarginBounds
-				Using PoliceTitre As New Font(Font.FontFamily, 14, FontStyle.Bold)
-					g.DrawString(Titre, PoliceTitre, Brushes.Black, Zone.Left, Zone.Top)
-					Dim Y As Single = Zone.Top + g.MeasureString(Titre, PoliceTitre).Height + 10
+				Using Page As New Bitmap(Zone.Width * 2, Zone.Height * 2), g As Graphics = Graphics.FromImage(Page)
+					g.Clear(Color.White)
+					g.ScaleTransform(2, 2)
+					Dim Y As Single = 0
+					Using PoliceTitre As New Font(Font.FontFamily, 14, FontStyle.Bold)
+						g.DrawString(Titre, PoliceTitre, Brushes.Black, 0, 0)
+						Y += g.MeasureString(Titre, PoliceTitre).Height + 10
+					End Using
 					Dim Colonnes As New List(Of Integer)
-					Dim Total As Integer = 0
 					For c As Integer = 0 To _Cols.Count - 1
-						If _Cols(c).Visible Then Colonnes.Add(c) : Total += LargeurColonne(c)
+						If _Cols(c).Visible Then Colonnes.Add(c)
 					Next
-					Dim Echelle As Single = Math.Min(1.0F, Zone.Width / CSng(Math.Max(Total, 1)))
-					Dim Etat As Drawing2D.GraphicsState = g.Save()
-					g.TranslateTransform(Zone.Left, Y)
-					g.ScaleTransform(Echelle, Echelle)
-					Dim Bas As Single = (Zone.Bottom - Y) / Echelle
-					Dim YL As Integer = 0
-					Dim Imprimee As Boolean = False
+					Dim Facteur As Single = 1
+					Dim Police As Font = PoliceCellule(Nothing)
+					Dim Largeurs As Dictionary(Of Integer, Integer) = LargeursImpression(g, Colonnes, Police, Facteur)
+					Dim Total As Integer = Largeurs.Values.Sum()
+					Dim Taille As Single = Police.Size
+					Do While Total > Zone.Width AndAlso Facteur > 0.2
+						Facteur = Facteur * Zone.Width / CSng(Total)
+						Police = New Font(Police.FontFamily, Taille * Facteur, Police.Style)
+						Largeurs = LargeursImpression(g, Colonnes, Police, Facteur)
+						Total = Largeurs.Values.Sum()
+					Loop
 					Dim l As Integer = 0
+					Dim Imprimee As Boolean = False
 					Do While l < Lignes.Count
 						If l = _Rows.Fixed AndAlso l < Suivante Then l = Suivante
 						If l >= Lignes.Count Then Exit Do
-						Dim H As Integer = HauteurLigne(l)
-						If l >= _Rows.Fixed AndAlso Imprimee AndAlso YL + H > Bas Then Exit Do
+						Dim H As Integer = CInt(g.MeasureString("Ag", Police).Height) + 4
+						For Each c As Integer In Colonnes
+							If Lignes(l).Images(c) IsNot Nothing Then H = Math.Max(H, CInt(Lignes(l).Images(c).Height * Facteur) + 2)
+						Next
+						If l >= _Rows.Fixed AndAlso Imprimee AndAlso Y + H > Zone.Height Then Exit Do
 						Dim X As Integer = 0
 						For Each c As Integer In Colonnes
-							DessinerCellule(g, l, c, New Rectangle(X, YL, LargeurColonne(c), H), False)
-							X += LargeurColonne(c)
+							DessinerCellule(g, l, c, New Rectangle(X, CInt(Y), Largeurs(c), H), False, Police, Facteur)
+							X += Largeurs(c)
 						Next
-						YL += H
+						Y += H
 						If l >= _Rows.Fixed Then Imprimee = True : Suivante = l + 1
 						l += 1
 					Loop
-					g.Restore(Etat)
-					e.HasMorePages = Suivante < Lignes.Count
+					e.Graphics.DrawImage(Page, Zone)
 				End Using
+				e.HasMorePages = Suivante < Lignes.Count
 			End Sub
 		Doc.Print()
 	End Sub
+
+	''' <summary>Each printed column's width: its widest content measured on the printer.</summary>
+	Private Function LargeursImpression(ByVal g As Graphics, ByVal Colonnes As List(Of Integer), ByVal Police As Font, ByVal Facteur As Single) As Dictionary(Of Integer, Integer)
+		Dim R As New Dictionary(Of Integer, Integer)
+		For Each c As Integer In Colonnes
+			R(c) = 10
+			For l As Integer = 0 To Lignes.Count - 1
+				R(c) = Math.Max(R(c), LargeurContenu(g, l, c, Police, Facteur))
+			Next
+		Next
+		Return R
+	End Function
 
 	''' <summary>Column layout, see the top of this file.</summary>
 	Public Property ColumnInfo As String
@@ -694,13 +718,13 @@ Public Class C1FlexGrid
 		Return Ligne >= _Rows.Fixed AndAlso _Cols(Colonne).DataType Is GetType(Boolean)
 	End Function
 
-	Private Function LargeurContenu(ByVal g As Graphics, ByVal Ligne As Integer, ByVal Colonne As Integer) As Integer
+	Private Function LargeurContenu(ByVal g As Graphics, ByVal Ligne As Integer, ByVal Colonne As Integer, Optional ByVal Police As Font = Nothing, Optional ByVal Facteur As Single = 1) As Integer
 		Dim L As Ligne = Lignes(Ligne)
 		If EstCaseACocher(Ligne, Colonne) Then Return 24
 		Dim Largeur As Integer = 6
-		If L.Images(Colonne) IsNot Nothing Then Largeur += L.Images(Colonne).Width + 2
+		If L.Images(Colonne) IsNot Nothing Then Largeur += CInt(L.Images(Colonne).Width * Facteur) + 2
 		Dim T As String = Texte(L.Valeurs(Colonne))
-		If T <> "" Then Largeur += CInt(Math.Ceiling(g.MeasureString(T, PoliceCellule(L.Styles(Colonne))).Width))
+		If T <> "" Then Largeur += CInt(Math.Ceiling(g.MeasureString(T, If(Police, PoliceCellule(L.Styles(Colonne)))).Width))
 		Return Largeur
 	End Function
 
@@ -781,7 +805,7 @@ Public Class C1FlexGrid
 	End Sub
 
 	''' <summary>One cell: background and text colours from its style (or the header's), the cursor row highlighted on screen, a tick box in a Boolean column, its image, its text.</summary>
-	Private Sub DessinerCellule(ByVal g As Graphics, ByVal Ligne As Integer, ByVal Colonne As Integer, ByVal Zone As Rectangle, ByVal Ecran As Boolean)
+	Private Sub DessinerCellule(ByVal g As Graphics, ByVal Ligne As Integer, ByVal Colonne As Integer, ByVal Zone As Rectangle, ByVal Ecran As Boolean, Optional ByVal Police As Font = Nothing, Optional ByVal Facteur As Single = 1)
 		Dim L As Ligne = Lignes(Ligne)
 		Dim S As CellStyle = L.Styles(Colonne)
 		Dim Entete As Boolean = Ligne < _Rows.Fixed
@@ -819,20 +843,21 @@ Public Class C1FlexGrid
 		Dim Gauche As Integer = Zone.Left + 2
 		Dim Image As Image = L.Images(Colonne)
 		If Image IsNot Nothing Then
-			Dim XI As Integer = If(T = "", Zone.Left + (Zone.Width - Image.Width) \ 2, Gauche)
-			g.DrawImage(Image, XI, Zone.Top + (Zone.Height - Image.Height) \ 2, Image.Width, Image.Height)
-			Gauche += Image.Width + 2
+			Dim LI As Integer = CInt(Image.Width * Facteur), HI As Integer = CInt(Image.Height * Facteur)
+			Dim XI As Integer = If(T = "", Zone.Left + (Zone.Width - LI) \ 2, Gauche)
+			g.DrawImage(Image, XI, Zone.Top + (Zone.Height - HI) \ 2, LI, HI)
+			Gauche += LI + 2
 		End If
 		If T = "" Then Exit Sub
 		Using Format As New StringFormat(StringFormatFlags.NoWrap), Encrier As New SolidBrush(Encre)
 			Format.LineAlignment = StringAlignment.Center
-			Format.Trimming = StringTrimming.EllipsisCharacter
+			If Ecran Then Format.Trimming = StringTrimming.EllipsisCharacter
 			Select Case _Cols(Colonne).TextAlign
 				Case TextAlignEnum.CenterCenter : Format.Alignment = StringAlignment.Center
 				Case TextAlignEnum.RightCenter : Format.Alignment = StringAlignment.Far
 				Case Else : Format.Alignment = StringAlignment.Near
 			End Select
-			g.DrawString(T, PoliceCellule(S), Encrier, New RectangleF(Gauche, Zone.Top, Zone.Right - Gauche - 2, Zone.Height), Format)
+			g.DrawString(T, If(Police, PoliceCellule(S)), Encrier, New RectangleF(Gauche, Zone.Top, Zone.Right - Gauche - 2, Zone.Height), Format)
 		End Using
 	End Sub
 
