@@ -14,7 +14,7 @@ Public Class TestsInformation
 		For Each Id As String In {"T6P1", "T6P2", "X6P3"}
 			ExecuteSQL("delete from pieces where id_piece=@p0", Id)
 		Next
-		ExecuteSQL("insert into pieces (id_piece, des_piece) values ('T6P1','Perceuse rouge'), ('T6P2','Scie perceuse'), ('X6P3','Ponceuse')")
+		ExecuteSQL("insert into pieces (id_piece, des_piece) values ('T6P1','Zorbeuse rouge'), ('T6P2','Scie zorbeuse'), ('X6P3','Ponzorbeuse')")
 		Using Frm As New FrmCherchePiece
 			Frm.Show()
 			' A mode's click runs the search with the typed text, as leaving the text box does.
@@ -29,14 +29,14 @@ Public Class TestsInformation
 			Frm.RdbSup2.PerformClick()
 			Assert.Equal({"X6P3"}, Liste(Frm.C1FGPieces))
 
-			Frm.TxtChamp.Text = "ceuse"
+			Frm.TxtChamp.Text = "orbeuse"
 			Frm.RdbFiltre1.PerformClick()
 			Frm.RdbSup0.PerformClick()
 			Assert.Equal({"T6P1", "T6P2", "X6P3"}, Liste(Frm.C1FGPieces))
-			Frm.TxtChamp.Text = "Perc"
+			Frm.TxtChamp.Text = "Zorb"
 			Frm.RdbSup1.PerformClick()
 			Assert.Equal({"T6P1"}, Liste(Frm.C1FGPieces))
-			Frm.TxtChamp.Text = "euse"
+			Frm.TxtChamp.Text = "beuse"
 			Frm.RdbSup2.PerformClick()
 			Assert.Equal({"T6P2", "X6P3"}, Liste(Frm.C1FGPieces))
 
