@@ -350,11 +350,13 @@ Module Declarations
 		vgMenuPret = New ContextMenuStrip
 		vgMenuPretComplet = New ContextMenuStrip
 		vgMenuEquipement = New ContextMenuStrip
-		' The information screens: the loan's here. The piece's (FrmInformationPiece, vgIdPiece_Info,
-		' into vgMenuPiece) and the borrower's (FrmInformationEmprunteur, vgIdElem_Info, into
-		' vgMenuEquipement and vgMenuPretComplet) are added here by the issue that brings them.
+		' The information screens: the piece's (vgIdPiece_Info), the loan's (vgPret_Info) and the
+		' borrower's (vgIdElem_Info).
+		vgMenuPiece.Items.Add(LireChaine(302), Nothing, AddressOf MenuInfoPiece)
 		vgMenuPret.Items.Add(LireChaine(4000), Nothing, AddressOf MenuInfoPret)
 		vgMenuPretComplet.Items.Add(LireChaine(4000), Nothing, AddressOf MenuInfoPret)
+		vgMenuPretComplet.Items.Add(LireChaine(228), Nothing, AddressOf MenuInfoEmprunteur)
+		vgMenuEquipement.Items.Add(LireChaine(228), Nothing, AddressOf MenuInfoEmprunteur)
 		For Each Menu As ContextMenuStrip In New ContextMenuStrip() {vgMenuPiece, vgMenuPret, vgMenuPretComplet, vgMenuEquipement}
 			Menu.Items.Add(LireChaine(21), Nothing, AddressOf MenuImprimerGrille)
 		Next
@@ -362,6 +364,18 @@ Module Declarations
 
 	Private Sub MenuInfoPret(ByVal sender As Object, ByVal e As EventArgs)
 		Using F As New FrmInfoPret
+			F.ShowDialog()
+		End Using
+	End Sub
+
+	Private Sub MenuInfoPiece(ByVal sender As Object, ByVal e As EventArgs)
+		Using F As New FrmInformationPiece
+			F.ShowDialog()
+		End Using
+	End Sub
+
+	Private Sub MenuInfoEmprunteur(ByVal sender As Object, ByVal e As EventArgs)
+		Using F As New FrmInformationEmprunteur
 			F.ShowDialog()
 		End Using
 	End Sub

@@ -201,7 +201,7 @@ Friend Class FrmInformationPiece
                 End If
             Case Else '-- Quitter
                 If boolCherche Then
-                    FrmCherchePiece.Dispose()
+                    vFrmCherchePiece.Dispose()
                 End If
                 Me.Close()
 		End Select
