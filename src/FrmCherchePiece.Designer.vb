@@ -59,7 +59,7 @@ Partial Class FrmCherchePiece
         Me.FraSup.Controls.Add(Me.RdbSup1)
         Me.FraSup.Controls.Add(Me.RdbSup0)
         Me.FraSup.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.FraSup.Location = New System.Drawing.Point(-5, 159)
+        Me.FraSup.Location = New System.Drawing.Point(-5, 105)
         Me.FraSup.Name = "FraSup"
         Me.FraSup.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.FraSup.Size = New System.Drawing.Size(169, 81)
@@ -112,7 +112,7 @@ Partial Class FrmCherchePiece
         Me.RdbFiltre0.Checked = True
         Me.RdbFiltre0.Cursor = System.Windows.Forms.Cursors.Default
         Me.RdbFiltre0.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RdbFiltre0.Location = New System.Drawing.Point(3, 95)
+        Me.RdbFiltre0.Location = New System.Drawing.Point(3, 41)
         Me.RdbFiltre0.Name = "RdbFiltre0"
         Me.RdbFiltre0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.RdbFiltre0.Size = New System.Drawing.Size(161, 17)
@@ -125,7 +125,7 @@ Partial Class FrmCherchePiece
         Me.RdbFiltre1.BackColor = System.Drawing.SystemColors.Control
         Me.RdbFiltre1.Cursor = System.Windows.Forms.Cursors.Default
         Me.RdbFiltre1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RdbFiltre1.Location = New System.Drawing.Point(3, 127)
+        Me.RdbFiltre1.Location = New System.Drawing.Point(3, 73)
         Me.RdbFiltre1.Name = "RdbFiltre1"
         Me.RdbFiltre1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.RdbFiltre1.Size = New System.Drawing.Size(153, 17)
@@ -139,7 +139,7 @@ Partial Class FrmCherchePiece
         Me.TxtChamp.BackColor = System.Drawing.SystemColors.Window
         Me.TxtChamp.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.TxtChamp.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.TxtChamp.Location = New System.Drawing.Point(3, 247)
+        Me.TxtChamp.Location = New System.Drawing.Point(3, 193)
         Me.TxtChamp.MaxLength = 0
         Me.TxtChamp.Name = "TxtChamp"
         Me.TxtChamp.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -176,7 +176,7 @@ Partial Class FrmCherchePiece
         Me.LblFiltre1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LblFiltre1.Cursor = System.Windows.Forms.Cursors.Default
         Me.LblFiltre1.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.LblFiltre1.Location = New System.Drawing.Point(3, 63)
+        Me.LblFiltre1.Location = New System.Drawing.Point(3, 9)
         Me.LblFiltre1.Name = "LblFiltre1"
         Me.LblFiltre1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.LblFiltre1.Size = New System.Drawing.Size(161, 17)

@@ -56,11 +56,20 @@ Friend Class FrmCherchePiece
         Else
             RetourValide = False
         End If
-        Me.Hide()
+        Rendre()
     End Sub
 
     Private Sub CmdVA1_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles CmdVA1.Click
         RetourValide = False
+        Rendre()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the search, hidden and not closed. The dialog result is what gives back, under Mono, the
+    ''' windows that ShowDialog disabled; hiding alone leaves them disabled there.
+    ''' </summary>
+    Private Sub Rendre()
+        DialogResult = If(RetourValide, DialogResult.OK, DialogResult.Cancel)
         Me.Hide()
     End Sub
 
