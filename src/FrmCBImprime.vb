@@ -36,11 +36,15 @@ Friend Class FrmCBImprime
 			Exit Sub
 		End If
 		RetourValide = True
+		' Mono re-enables the caller's windows only when a dialog ends with a result.
+		DialogResult = DialogResult.OK
 		Me.Hide()
 	End Sub
 
 	Private Sub CmdVA1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdVA1.Click
 		RetourValide = False
+		' Mono re-enables the caller's windows only when a dialog ends with a result.
+		DialogResult = DialogResult.Cancel
 		Me.Hide()
 	End Sub
 End Class

@@ -58,7 +58,8 @@ Friend Class FrmRetourLignePret
 		End If
 		RetourValide = True
 		' Hiding instead of closing keeps the form and its entered values available once it is
-		' dismissed.
+		' dismissed. Mono re-enables the caller's windows only when a dialog ends with a result.
+		DialogResult = DialogResult.OK
 		Me.Hide()
 	End Sub
 
@@ -76,6 +77,8 @@ Friend Class FrmRetourLignePret
 
 	Private Sub CmdVA1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdVA1.Click
 		RetourValide = False
+		' Mono re-enables the caller's windows only when a dialog ends with a result.
+		DialogResult = DialogResult.Cancel
 		Me.Hide()
 	End Sub
 End Class
