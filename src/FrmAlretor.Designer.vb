@@ -18,12 +18,16 @@ Partial Class FrmAlretor
 	'Requise par le Concepteur Windows Form
 	Private components As System.ComponentModel.IContainer
 	Public WithEvents _TlbPrincipal_Planning As System.Windows.Forms.ToolStripButton
+	Public WithEvents _TlbPrincipal_Pieces As System.Windows.Forms.ToolStripButton
+	Public WithEvents _TlbPrincipal_Emprunteurs As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_Parametres As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_Quitter As System.Windows.Forms.ToolStripButton
 	Public WithEvents TlbPrincipal As System.Windows.Forms.ToolStrip
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.TlbPrincipal = New System.Windows.Forms.ToolStrip()
 		Me._TlbPrincipal_Planning = New System.Windows.Forms.ToolStripButton()
+		Me._TlbPrincipal_Pieces = New System.Windows.Forms.ToolStripButton()
+		Me._TlbPrincipal_Emprunteurs = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_Parametres = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_Quitter = New System.Windows.Forms.ToolStripButton()
 		Me.TlbPrincipal.SuspendLayout()
@@ -32,7 +36,7 @@ Partial Class FrmAlretor
 		'TlbPrincipal
 		'
 		Me.TlbPrincipal.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Planning, Me._TlbPrincipal_Parametres, Me._TlbPrincipal_Quitter})
+		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Planning, Me._TlbPrincipal_Pieces, Me._TlbPrincipal_Emprunteurs, Me._TlbPrincipal_Parametres, Me._TlbPrincipal_Quitter})
 		Me.TlbPrincipal.Location = New System.Drawing.Point(0, 0)
 		Me.TlbPrincipal.Name = "TlbPrincipal"
 		Me.TlbPrincipal.Size = New System.Drawing.Size(640, 54)
@@ -43,6 +47,18 @@ Partial Class FrmAlretor
 		Me._TlbPrincipal_Planning.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
 		Me._TlbPrincipal_Planning.Name = "_TlbPrincipal_Planning"
 		Me._TlbPrincipal_Planning.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+		'
+		'_TlbPrincipal_Pieces
+		'
+		Me._TlbPrincipal_Pieces.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+		Me._TlbPrincipal_Pieces.Name = "_TlbPrincipal_Pieces"
+		Me._TlbPrincipal_Pieces.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+		'
+		'_TlbPrincipal_Emprunteurs
+		'
+		Me._TlbPrincipal_Emprunteurs.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+		Me._TlbPrincipal_Emprunteurs.Name = "_TlbPrincipal_Emprunteurs"
+		Me._TlbPrincipal_Emprunteurs.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
 		'
 		'_TlbPrincipal_Parametres
 		'

@@ -6,7 +6,7 @@ Friend Class FrmAlretor
 
 	Private Sub FrmAlretor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Icon = Obj_Res_AlreTor.LireResIcone(10)
-		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 3, New Short() {0, 1, 2}, New Short() {35, 88, 27}, New Short() {373, 79, 22})
+		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 5, New Short() {0, 1, 2, 3, 4}, New Short() {35, 46, 18, 88, 27}, New Short() {373, 113, 69, 79, 22})
 	End Sub
 
 	Private Sub TlbPrincipal_Planning_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Planning.Click
@@ -14,6 +14,16 @@ Friend Class FrmAlretor
 		PlanningFrm.Prechargement()
 		DoubleClicPlageDate(PlanningFrm.TxtDate0, PlanningFrm.TxtDate1)
 		PlanningFrm.Show()
+	End Sub
+
+	Private Sub TlbPrincipal_Pieces_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Pieces.Click
+		Dim PiecesFrm As New FrmPieces
+		PiecesFrm.Show()
+	End Sub
+
+	Private Sub TlbPrincipal_Emprunteurs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Emprunteurs.Click
+		Dim EmprunteursFrm As New FrmEmprunteurs
+		EmprunteursFrm.Show()
 	End Sub
 
 	Private Sub TlbPrincipal_Parametres(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Parametres.Click

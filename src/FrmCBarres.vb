@@ -3,8 +3,9 @@ Imports C1.Win.C1FlexGrid
 Friend Class FrmCBarres
 
 	''' <summary>
-	''' True between Prechargement and the first Activated. RemplirC1FGPieces exits while it is set,
-	''' so filling the family combo does not query the database before the form is shown.
+	''' True between Prechargement and the first Activated (or Shown: Mono raises no Activated
+	''' without a window manager). RemplirC1FGPieces exits while it is set, so filling the family
+	''' combo does not query the database before the form is shown.
 	''' </summary>
 	Private AffichageNumUn As Boolean
 	
@@ -37,7 +38,7 @@ Friend Class FrmCBarres
     '********************************************************************************************************
     '                               FEN2CB_ACTIVATED
     '********************************************************************************************************
-    Private Sub FrmCBarres_Activated(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Activated
+    Private Sub FrmCBarres_Activated(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Activated, MyBase.Shown
         If AffichageNumUn Then
             AffichageNumUn = False
 

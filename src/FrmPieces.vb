@@ -64,12 +64,14 @@ Friend Class FrmPieces
 
         chkFiltre.Text = LireChaine(372)
 
-        RemplirCbo("etats", "id_etat", "", CboFiltreEtat, False, True, False)
-        RemplirCbo("fpieces", "id_fp", "", CboFiltreFamille, False, True, False)
-
-
+        ' The edit combos are filled first: filling a filter combo reloads the list, which shows the
+        ' first piece in them.
         RemplirCbo("etats", "id_etat", "", CboEtat, True, False, True)
         RemplirCbo("fpieces", "id_fp", "", CboFamille, True, False, True)
+
+
+        RemplirCbo("etats", "id_etat", "", CboFiltreEtat, False, True, False)
+        RemplirCbo("fpieces", "id_fp", "", CboFiltreFamille, False, True, False)
 
 
         LblFam.Text = LireChaine(34)

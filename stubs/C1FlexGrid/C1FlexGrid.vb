@@ -313,6 +313,8 @@ Public Class C1FlexGrid
 		SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.Selectable Or ControlStyles.ResizeRedraw, True)
 		_Rows = New RowCollection(Me)
 		_Cols = New ColumnCollection(Me)
+		' A new grid holds its header row: forms caption the columns before filling (FrmEmprunteurs).
+		_Rows.Count = _Rows.Fixed
 		BackColor = SystemColors.Window
 		BarreV.Dock = DockStyle.Right
 		BarreH.Dock = DockStyle.Bottom
