@@ -1,6 +1,9 @@
 Friend Class FrmChercheEmprunteur
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>Set by FrmRechEmpr.PreChargement: the borrowers not usable are hidden unless vgInutilisableOK, and the choice goes to vgIdElem too.</summary>
+    Protected ChoixPret As Boolean
+
     Private Sub FrmChercheEquip_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Text = LireChaine(186)
         LblService.Text = LireChaine(115)
@@ -61,6 +64,7 @@ Friend Class FrmChercheEmprunteur
         ' The department condition is built first, so a text condition is appended with "and" when
         ' both exist and opens the clause with "where" otherwise.
         If varOptionsSup <> "" Then If varWhere = "" Then varWhere = "where " & varOptionsSup Else varWhere = varWhere & " and " & varOptionsSup
+        If ChoixPret And Not vgInutilisableOK Then varWhere = If(varWhere = "", "where ", varWhere & " and ") & "utilisable=1"
 
         OuvrirDataSet("select id_empr,des_elem,id_service,nom_resp from emprunteurs " & varWhere & " order by id_empr", Rst1)
 
@@ -73,6 +77,7 @@ Friend Class FrmChercheEmprunteur
         If C1FGDesti.Row > 0 Then
             ' Column 0 holds id_empr, which is also the key used to look up the photo.
             vgIdElem_Info = C1FGDesti(C1FGDesti.Row, 0)
+            If ChoixPret Then vgIdElem = vgIdElem_Info
             RetourValide = True
         Else
             RetourValide = False
