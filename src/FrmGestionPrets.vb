@@ -767,6 +767,7 @@ Partial Friend Class FrmGestionPrets
         IdElem = C1FGPrets(C1FGPrets.Row, 10)
         OuvrirDataSet("select nl_pr,id_piece,comdep,comret,id_etat,dr_pr_dem from lignes_prets where num_pr=" & FcStr(vgNumPret) & " and etat=0", rs)
         For i = 0 To rs.Tables(0).Rows.Count - 1
+            IdMagasin = "" : CodeAdrDep = "" : CodeAdrRet = ""
             ' The movement dates are set before the availability check for each line: today for
             ' the start, and the line's requested return date for the return.
             vgDateDepMvt = Today

@@ -9,7 +9,7 @@ Public Class TestsImpression
 	End Sub
 
 	''' <summary>Waits for the PDF that cups-pdf writes in ~/PDF after Depuis holding Marque, and gives its text.</summary>
-	Private Shared Function TextePDF(ByVal Depuis As Date, ByVal Marque As String) As String
+	Friend Shared Function TextePDF(ByVal Depuis As Date, ByVal Marque As String) As String
 		Dim Dossier As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 		For Essai As Integer = 1 To 60
 			If Directory.Exists(Dossier) Then
