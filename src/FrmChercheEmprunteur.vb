@@ -83,7 +83,8 @@ Friend Class FrmChercheEmprunteur
             RetourValide = False
         End If
         ' Hiding ends the modal display without disposing the form, so RetourValide can still be
-        ' read.
+        ' read. Mono re-enables the caller's windows only when a dialog ends with a result.
+        DialogResult = If(RetourValide, DialogResult.OK, DialogResult.Cancel)
         Me.Hide()
     End Sub
 
@@ -116,6 +117,7 @@ Friend Class FrmChercheEmprunteur
 
     Private Sub CmdVA1_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles CmdVA1.Click
         RetourValide = False
+        DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 
