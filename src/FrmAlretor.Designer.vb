@@ -17,6 +17,7 @@ Partial Class FrmAlretor
 	End Sub
 	'Requise par le Concepteur Windows Form
 	Private components As System.ComponentModel.IContainer
+	Public WithEvents _TlbPrincipal_Prets As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_MvtsRapides As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_Planning As System.Windows.Forms.ToolStripButton
 	Public WithEvents _TlbPrincipal_Pieces As System.Windows.Forms.ToolStripButton
@@ -26,6 +27,7 @@ Partial Class FrmAlretor
 	Public WithEvents TlbPrincipal As System.Windows.Forms.ToolStrip
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.TlbPrincipal = New System.Windows.Forms.ToolStrip()
+		Me._TlbPrincipal_Prets = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_MvtsRapides = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_Planning = New System.Windows.Forms.ToolStripButton()
 		Me._TlbPrincipal_Pieces = New System.Windows.Forms.ToolStripButton()
@@ -38,11 +40,17 @@ Partial Class FrmAlretor
 		'TlbPrincipal
 		'
 		Me.TlbPrincipal.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_MvtsRapides, Me._TlbPrincipal_Planning, Me._TlbPrincipal_Pieces, Me._TlbPrincipal_Emprunteurs, Me._TlbPrincipal_Parametres, Me._TlbPrincipal_Quitter})
+		Me.TlbPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbPrincipal_Prets, Me._TlbPrincipal_MvtsRapides, Me._TlbPrincipal_Planning, Me._TlbPrincipal_Pieces, Me._TlbPrincipal_Emprunteurs, Me._TlbPrincipal_Parametres, Me._TlbPrincipal_Quitter})
 		Me.TlbPrincipal.Location = New System.Drawing.Point(0, 0)
 		Me.TlbPrincipal.Name = "TlbPrincipal"
 		Me.TlbPrincipal.Size = New System.Drawing.Size(640, 54)
 		Me.TlbPrincipal.TabIndex = 0
+		'
+		'_TlbPrincipal_Prets
+		'
+		Me._TlbPrincipal_Prets.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+		Me._TlbPrincipal_Prets.Name = "_TlbPrincipal_Prets"
+		Me._TlbPrincipal_Prets.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
 		'
 		'_TlbPrincipal_MvtsRapides
 		'

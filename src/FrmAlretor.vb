@@ -6,7 +6,12 @@ Friend Class FrmAlretor
 
 	Private Sub FrmAlretor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Icon = Obj_Res_AlreTor.LireResIcone(10)
-		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 6, New Short() {0, 1, 2, 3, 4, 5}, New Short() {102, 35, 46, 18, 88, 27}, New Short() {321, 373, 113, 69, 79, 22})
+		Obj_Res_AlreTor.InitToolStrip(TlbPrincipal, 7, New Short() {0, 1, 2, 3, 4, 5, 6}, New Short() {84, 102, 35, 46, 18, 88, 27}, New Short() {201, 321, 373, 113, 69, 79, 22})
+	End Sub
+
+	Private Sub TlbPrincipal_Prets_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Prets.Click
+		Dim PretsFrm As New FrmGestionPrets
+		PretsFrm.Show()
 	End Sub
 
 	Private Sub TlbPrincipal_MvtsRapides_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_MvtsRapides.Click
