@@ -101,14 +101,6 @@ Public Class TextDropList
 		Deroulant.Padding = Padding.Empty
 		Deroulant.AutoSize = False
 		Deroulant.Items.Add(Hote)
-		' Mono's host disposes the list from its finalizer, off the window thread, which ends the
-		' program; the list goes with this control instead (Dispose).
-		GC.SuppressFinalize(Hote)
-	End Sub
-
-	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-		If disposing Then Deroulant.Dispose()
-		MyBase.Dispose(disposing)
 	End Sub
 
 	'=== Texte et ligne choisie ===
