@@ -81,9 +81,6 @@ Friend Class FrmInformationEmprunteur
                 ' The search is made once and hidden after each use; it hands back vgIdElem_Info.
                 If vFrmChercheEmprunteur Is Nothing Then vFrmChercheEmprunteur = New FrmChercheEmprunteur
                 vFrmChercheEmprunteur.ShowDialog()
-                ' The search ends by hiding itself without a dialog result, which under Mono leaves
-                ' this window disabled.
-                Me.Enabled = True
                 If RetourValide Then LectureEmprunteur()
             Case Else '-- Quitter
                 If vFrmChercheEmprunteur IsNot Nothing Then vFrmChercheEmprunteur.Dispose()
