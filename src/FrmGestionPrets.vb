@@ -217,6 +217,7 @@ Partial Friend Class FrmGestionPrets
                 End If
             Else
                 C1FGLignes.Rows.Count = 1
+                strPretChoisi = ""
             End If
         End If
         Cursor.Current = Cursors.Default
@@ -444,6 +445,7 @@ Partial Friend Class FrmGestionPrets
                         menuLigne.TlbFonctions.Items(2).Visible = False
                     End If
                     menuLigne.ShowDialog()
+                    strPretChoisi = ""
                     RemplirLignesPret()
                 Else
                     Beep()

@@ -54,6 +54,8 @@ Friend Class FrmResteARentrer
         If e.Button = Windows.Forms.MouseButtons.Right And C1FGPieces.Row > 0 Then
             ' Column 1 holds id_piece from the query; the Row > 0 test skips the header row.
             vgIdPiece_Info = C1FGPieces.Item(C1FGPieces.Row, 1)
+            vgC1FGPrGrid = C1FGPieces
+            vgTitrePrGrid = Me.Text
             Me.ContextMenuStrip = vgMenuPiece
         End If
     End Sub

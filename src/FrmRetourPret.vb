@@ -294,6 +294,8 @@ Friend Class FrmRetourPret
 				' context menu.
 				If e.Button = System.Windows.Forms.MouseButtons.Right Then
 					vgIdPiece_Info = C1FGLignes(C1FGLignes.Row, 3)
+					vgC1FGPrGrid = C1FGLignes
+					vgTitrePrGrid = Me.Text
 					Me.ContextMenuStrip = vgMenuPiece
 				End If
 			End If

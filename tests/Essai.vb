@@ -30,6 +30,11 @@ Public MustInherit Class Essai
 		Obj_Res_AlreTor = Res
 	End Sub
 
+	''' <summary>A right click on the control, away from any cell: a grid keeps its cursor cell.</summary>
+	Protected Shared Sub ClicDroit(ByVal Cible As Control)
+		GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Cible, {New MouseEventArgs(MouseButtons.Right, 1, -1, -1, 0)})
+	End Sub
+
 	Protected Shared Function Valeur(ByVal SQL As String) As Object
 		Dim DS As DataSet
 		OuvrirDataSet(SQL, DS)

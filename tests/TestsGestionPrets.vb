@@ -138,6 +138,58 @@ Public Class TestsGestionPrets
 	End Sub
 
 	<Fact>
+	Public Sub LePanneauDesLignesSeRechargeApresUnFiltreVideEtUneLigneModifiee()
+		AjouterPret("T8GM1", "T8G1", Nothing, 1, J, J, J.AddDays(5))
+		AjouterLigne("T8GM1", 1, "T8GA", 1, J, J.AddDays(5))
+		Using Frm As FrmGestionPrets = Ecran(False)
+			' A start date that lists nothing, then the loan listed again with its line.
+			Frm.TxtDate0.Focus()
+			Frm.TxtDate0.Text = "01/02/2021"
+			Frm.C1FGPrets.Focus()
+			Assert.Equal(1, Frm.C1FGLignes.Rows.Count)
+			Frm.TxtDate0.Focus()
+			Frm.TxtDate0.Text = "01/01/2021"
+			Frm.C1FGPrets.Focus()
+			Assert.Equal("T8GA", Frm.C1FGLignes(1, 1))
+
+			' The line's dialog saves a new return date and a comment, which the panel shows.
+			Frm.C1FGLignes.Row = 1
+			Using Minuterie As New Timer With {.Interval = 100}
+				AddHandler Minuterie.Tick,
+					Sub()
+						Dim Ligne As FrmCreaSortiePret = Application.OpenForms.OfType(Of FrmCreaSortiePret).FirstOrDefault()
+						If Ligne Is Nothing OrElse Not Ligne.Visible Then Exit Sub
+						Minuterie.Stop()
+						Ligne.TxtDateRetDem.Text = "20/01/2021"
+						Ligne.TxtAdrBS7.Text = "Rayure"
+						Ligne._TlbFonctions_Button3.PerformClick()
+					End Sub
+				Minuterie.Start()
+				Frm._TlbFonctions_Button1.PerformClick()
+			End Using
+			Assert.Equal("20/01/2021", Frm.C1FGLignes(1, 6))
+			Assert.Equal("Rayure", Frm.C1FGLignes(1, 10))
+		End Using
+	End Sub
+
+	<Fact>
+	Public Sub ImprimerDuMenuDUnePieceDehorsImprimeCetteListe()
+		AjouterPret("T8GR1", "T8G1", Nothing, 1, J, J, J.AddDays(5))
+		AjouterLigne("T8GR1", 1, "T8GA", 1, J, J.AddDays(5))
+		If vgMenuPiece Is Nothing Then CreerMenusContextuels()
+		vgC1FGPrGrid = Nothing
+		Using Frm As New FrmResteARentrer
+			Frm.TxtAdrBS0.Text = "T8GR1"
+			Frm.Show()
+			Frm.C1FGPieces.Row = 1
+			ClicDroit(Frm.C1FGPieces)
+			Frm.ContextMenuStrip.Items(1).PerformClick()
+			Assert.Same(Frm.C1FGPieces, vgC1FGPrGrid)
+			Assert.Equal(Frm.Text, vgTitrePrGrid)
+		End Using
+	End Sub
+
+	<Fact>
 	Public Sub UnPretSoldeNeSeModifieNiNeSortNiNeRentreNiNeSeSolde()
 		AjouterPret("T8GF1", "T8G1", Nothing, 3, J, J, J.AddDays(5))
 		Using Frm As FrmGestionPrets = Ecran(True)

@@ -62,6 +62,23 @@ Public Class TestsRetour
 	End Sub
 
 	<Fact>
+	Public Sub ImprimerDuMenuDUnePieceImprimeLesLignesDuRetour()
+		PretSorti("T4R3", {"T4RF"})
+		If vgMenuPiece Is Nothing Then CreerMenusContextuels()
+		vgC1FGPrGrid = Nothing
+		Using Frm As New FrmRetourPret
+			Frm.Show()
+			' A right click outside the tick column, then the print entry of the piece menu.
+			Frm.C1FGLignes.Row = 1
+			Frm.C1FGLignes.Col = 3
+			ClicDroit(Frm.C1FGLignes)
+			Frm.ContextMenuStrip.Items(1).PerformClick()
+			Assert.Same(Frm.C1FGLignes, vgC1FGPrGrid)
+			Assert.Equal(Frm.Text, vgTitrePrGrid)
+		End Using
+	End Sub
+
+	<Fact>
 	Public Sub LeRetourDUneLigneDemandeUneDateValable()
 		' As FrmRetourPret's line edit prepares it before ShowDialog, for an open line.
 		RetourValide = False
