@@ -485,7 +485,7 @@ Module Declarations
 	End Sub
 
 	''' <summary>Nothing (saved as null) for an empty text, as FcStr writes it.</summary>
-	Private Function Vide(ByVal Valeur As String) As String
+	Public Function Vide(ByVal Valeur As String) As String
 		If Valeur = "" Then Return Nothing
 		Return Valeur
 	End Function

@@ -68,7 +68,7 @@ Friend Class FrmCreaSortiePret
 		Try
 			SortirPieceMagAdr(TxtAdrBS2.Text, Today, TxtAdrBS1.Text, AfficheStr(DSLigne.Tables(0).Rows(0).Item(0)), TxtAdrBS7.Text, AfficheStr(DSLigne.Tables(0).Rows(0).Item(1)))
 			ExecuteSQL("update lignes_prets set etat=1,dd_pr_reel=@p0,dd_pr_dem=@p1,dr_pr_dem=@p2,comdep=@p3 where num_pr=@p4 and nl_pr=@p5",
-					   Today, CDate(TxtDateDepDem.Text), CDate(TxtDateRetDem.Text), If(TxtAdrBS7.Text = "", Nothing, TxtAdrBS7.Text), TxtAdrBS0.Text, CInt(TxtAdrBS4.Text))
+					   Today, CDate(TxtDateDepDem.Text), CDate(TxtDateRetDem.Text), Vide(TxtAdrBS7.Text), TxtAdrBS0.Text, CInt(TxtAdrBS4.Text))
 			vgTransaction.Commit()
 		Catch ex As Exception
 			vgTransaction.Rollback()
@@ -86,7 +86,7 @@ Friend Class FrmCreaSortiePret
 		If Not DatesValides() Then Exit Sub
 		Try
 			ExecuteSQL("update lignes_prets set dd_pr_dem=@p0,dr_pr_dem=@p1,comdep=@p2 where num_pr=@p3 and nl_pr=@p4",
-					   CDate(TxtDateDepDem.Text), CDate(TxtDateRetDem.Text), If(TxtAdrBS7.Text = "", Nothing, TxtAdrBS7.Text), TxtAdrBS0.Text, CInt(TxtAdrBS4.Text))
+					   CDate(TxtDateDepDem.Text), CDate(TxtDateRetDem.Text), Vide(TxtAdrBS7.Text), TxtAdrBS0.Text, CInt(TxtAdrBS4.Text))
 		Catch ex As Exception
 			Obj_Res_AlreTor.Message(375, ex.Message)
 			Exit Sub

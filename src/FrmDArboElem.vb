@@ -167,7 +167,7 @@ Friend Class FrmDArboElem
 
 		' The key is trimmed and upper-cased as FrmDElem does; an empty key is refused by the database.
 		TxtDArbo0.Text = UCase(Trim(TxtDArbo0.Text))
-		Dim Cle As Object = If(TxtDArbo0.Text = "", Nothing, TxtDArbo0.Text)
+		Dim Cle As String = Vide(TxtDArbo0.Text)
 		Try
 			If EditionMagasin Then
 				If NumActionEnCours = 0 Then
