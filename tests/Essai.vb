@@ -19,13 +19,14 @@ Friend Class ResEssai
 	End Function
 End Class
 
-''' <summary>Base of the tests: the start's connection on the test database, and the recorder of messages.</summary>
+''' <summary>Base of the tests: the start's connection on the test database and context menus, and the recorder of messages.</summary>
 Public MustInherit Class Essai
 	Friend Res As New ResEssai
 
 	Protected Sub New()
 		Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
 		If vgConnexion Is Nothing Then OuvrirConnexion()
+		If vgMenuPiece Is Nothing Then CreerMenusContextuels()
 		vgTransaction = Nothing
 		Obj_Res_AlreTor = Res
 	End Sub

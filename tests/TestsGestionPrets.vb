@@ -176,7 +176,6 @@ Public Class TestsGestionPrets
 	Public Sub ImprimerDuMenuDUnePieceDehorsImprimeCetteListe()
 		AjouterPret("T8GR1", "T8G1", Nothing, 1, J, J, J.AddDays(5))
 		AjouterLigne("T8GR1", 1, "T8GA", 1, J, J.AddDays(5))
-		If vgMenuPiece Is Nothing Then CreerMenusContextuels()
 		vgC1FGPrGrid = Nothing
 		Using Frm As New FrmResteARentrer
 			Frm.TxtAdrBS0.Text = "T8GR1"

@@ -64,7 +64,6 @@ Public Class TestsRetour
 	<Fact>
 	Public Sub ImprimerDuMenuDUnePieceImprimeLesLignesDuRetour()
 		PretSorti("T4R3", {"T4RF"})
-		If vgMenuPiece Is Nothing Then CreerMenusContextuels()
 		vgC1FGPrGrid = Nothing
 		Using Frm As New FrmRetourPret
 			Frm.Show()
