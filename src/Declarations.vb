@@ -305,6 +305,8 @@ Module Declarations
 		Imprimante.PrintController = New ImpressionParImage
 		Return True
 	End Function
+
+	''' <summary>
 	''' Readies a list grid: the cursor row shown across the row, no editing in place. Mode 1 (lists
 	''' kept in the order they are read, whose rows the forms find again by index) turns sorting by a
 	''' header click off; mode 2 keeps what the form's designer set.

@@ -29,11 +29,7 @@ Friend Class FrmCreaSortiePret
 		' A tool bar click leaves the focus in the field, so what was typed is completed here.
 		QuitteChampDate(TxtDateDepDem)
 		QuitteChampDate(TxtDateRetDem)
-		If Not IsDate(TxtDateDepDem.Text) Or Not IsDate(TxtDateRetDem.Text) Then
-			Obj_Res_AlreTor.Message(26, "")
-			Return False
-		End If
-		If CDate(TxtDateRetDem.Text) < CDate(TxtDateDepDem.Text) Then
+		If Not (IsDate(TxtDateDepDem.Text) AndAlso IsDate(TxtDateRetDem.Text)) OrElse CDate(TxtDateRetDem.Text) < CDate(TxtDateDepDem.Text) Then
 			Obj_Res_AlreTor.Message(26, "")
 			Return False
 		End If

@@ -573,10 +573,11 @@ Public Class C1FlexGrid
 					Loop
 					Dim l As Integer = 0
 					Dim Imprimee As Boolean = False
+					Dim HauteurTexte As Integer = CInt(g.MeasureString("Ag", Police).Height) + 4
 					Do While l < Lignes.Count
 						If l = _Rows.Fixed AndAlso l < Suivante Then l = Suivante
 						If l >= Lignes.Count Then Exit Do
-						Dim H As Integer = CInt(g.MeasureString("Ag", Police).Height) + 4
+						Dim H As Integer = HauteurTexte
 						For Each c As Integer In Colonnes
 							If Lignes(l).Images(c) IsNot Nothing Then H = Math.Max(H, CInt(Lignes(l).Images(c).Height * Facteur) + 2)
 						Next
