@@ -11,7 +11,7 @@ Public Class TestsEmprunteurs
 		ExecuteSQL("delete from emprunteurs where id_empr in ('TEM1','TEM2','TEM2B')")
 		ExecuteSQL("insert into emprunteurs (id_empr,des_elem) values('TEM2','Atelier')")
 		ExecuteSQL("insert into pieces (id_piece,des_piece) values('TEMPC','Perceuse')")
-		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,etat) values('TEMP2','TEM2','Chantier','2026-03-02',2)")
+		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,ddprdem,drprdem,etat) values('TEMP2','TEM2','Chantier','2026-03-02','2026-03-02','2026-03-02',2)")
 		ExecuteSQL("insert into mvts_pieces values('TEMPC','Chantier','2026-03-02 09:00',0,'TEM2','TEMP2',1,null,null,null)")
 	End Sub
 

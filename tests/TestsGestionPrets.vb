@@ -19,8 +19,6 @@ Public Class TestsGestionPrets
 			AjouterPiece(Id, 0)
 		Next
 		If ObjImpression Is Nothing Then ObjImpression = New ClsImpression
-		' The program gives every loan its dates; some tests' loans have none, which the list cannot show.
-		ExecuteSQL("update prets set ddprdem=coalesce(ddprdem,dcrea_bs),drprdem=coalesce(drprdem,dcrea_bs) where ddprdem is null or drprdem is null")
 	End Sub
 
 	''' <summary>The screen on the loans created in January 2021 (closed ones too if Soldes), with the ticked loans.</summary>

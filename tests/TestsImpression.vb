@@ -33,7 +33,7 @@ Public Class TestsImpression
 		ExecuteSQL("delete from emprunteurs where id_empr='TIMPE'")
 		ExecuteSQL("insert into emprunteurs (id_empr,des_elem) values ('TIMPE','Atelier Nord')")
 		ExecuteSQL("insert into pieces (id_piece,des_piece) values ('TIMPA','Perceuse'),('TIMPB','Echelle')")
-		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs) values ('TIMP1','TIMPE','Chantier','2026-03-02')")
+		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,ddprdem,drprdem) values ('TIMP1','TIMPE','Chantier','2026-03-02','2026-03-02','2026-03-02')")
 		ExecuteSQL("insert into lignes_prets (num_pr,nl_pr,id_piece) values ('TIMP1',2,'TIMPB'),('TIMP1',1,'TIMPA')")
 		Dim Depuis As Date = Date.UtcNow.AddSeconds(-1)
 

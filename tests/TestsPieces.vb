@@ -17,7 +17,7 @@ Public Class TestsPieces
 		ExecuteSQL("insert into fpieces values('TPF','Pièces d''essai')")
 		ExecuteSQL("insert into emprunteurs (id_empr,des_elem) values('TPE','Atelier')")
 		ExecuteSQL("insert into pieces (id_piece,id_fp,des_piece,cbarres) values('TP1','TPF','Perceuse','TPCB1'),('TP2','TPF','Scie','TPCB2')")
-		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,etat) values('TPP1','TPE','Chantier','2026-03-02',2)")
+		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,ddprdem,drprdem,etat) values('TPP1','TPE','Chantier','2026-03-02','2026-03-02','2026-03-02',2)")
 		ExecuteSQL("insert into lignes_prets (num_pr,nl_pr,id_piece,etat) values('TPP1',1,'TP1',2)")
 		ExecuteSQL("insert into mvts_pieces values('TP1','Chantier','2026-03-02 09:00',0,'TPE','TPP1',1,null,null,null)")
 	End Sub

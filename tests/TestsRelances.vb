@@ -12,7 +12,7 @@ Public Class TestsRelances
 		ExecuteSQL("delete from emprunteurs where id_empr=@p0", "E" & Num)
 		ExecuteSQL("insert into services values(@p0,@p1,@p2) on conflict do nothing", "TRELSERV", "Service", "service@exemple.org")
 		ExecuteSQL("insert into emprunteurs (id_empr,id_service,des_elem,email) values(@p0,@p1,@p2,@p3)", "E" & Num, "TRELSERV", "Emprunteur", EmailEmpr)
-		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs) values(@p0,@p1,@p2,@p3)", Num, "E" & Num, "Objet du prêt", Today)
+		ExecuteSQL("insert into prets (num_pr,id_empr,objet,dcrea_bs,ddprdem,drprdem) values(@p0,@p1,@p2,@p3,@p3,@p3)", Num, "E" & Num, "Objet du prêt", Today)
 		vgNumPret = Num
 		vgIdElem = "E" & Num
 		vgUtilisateur = "testeur"
