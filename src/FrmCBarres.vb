@@ -231,7 +231,7 @@ Friend Class FrmCBarres
                 If RetourValide Then
                     C1FGPieces.AddItem(FEnr.TxtTaches26.Text & vbTab & FEnr.TxtTaches27.Text & vbTab &
                                FEnr.TxtTaches28.Text & vbTab & FEnr.TxtTaches29.Text & vbTab &
-                               FEnr.TxtTaches30.Text & vbTab & FEnr.TxtTaches31.Text & vbTab & FEnr.TxtTaches32.Text)
+                               FEnr.TxtTaches30.Text & vbTab & FEnr.TxtTaches31.Text & vbTab & FEnr.TxtTaches32.Text & vbTab & FEnr.TxtTaches33.Text)
                 End If
                 FEnr.Dispose()
                 FEnr.Dispose()
@@ -260,14 +260,14 @@ Friend Class FrmCBarres
                         C1FGPieces.Item(C1FGPieces.Row, 6) = FEdit.TxtTaches32.Text
                         C1FGPieces.Item(C1FGPieces.Row, 7) = FEdit.TxtTaches33.Text
 
-                        ' The grid cell takes the new code before the duplicate check. The
-                        ' database is updated only when CBExisteDeja returns False.
+                        ' The database and the grid cell take the new code only when CBExisteDeja
+                        ' returns False.
                         If FEdit.TxtTaches27.Text <> C1FGPieces.Item(C1FGPieces.Row, 1) Then
-                            C1FGPieces.Item(C1FGPieces.Row, 1) = FEdit.TxtTaches27.Text
                             If CBExisteDeja(FcStr(C1FGPieces.Item(C1FGPieces.Row, 0)), FcStr(FEdit.TxtTaches27.Text)) Then
                                 Obj_Res_AlreTor.Message(289, "")
                             Else
                                 ExecuteSQL("update pieces set cbarres=" & FcStr(FEdit.TxtTaches27.Text) & " where id_piece=" & FcStr(C1FGPieces.Item(C1FGPieces.Row, 0)))
+                                C1FGPieces.Item(C1FGPieces.Row, 1) = FEdit.TxtTaches27.Text
                             End If
                         End If
                         ' Row 0 is the header, so copying the count to every line is offered only
@@ -350,9 +350,9 @@ Friend Class FrmCBarres
         End If
         ' Column 4 at 0 means portrait; any other value means landscape.
         If DSet1.Tables(0).Rows(0).Item(4) = 0 Then
-            Imprimante.PrinterSettings.DefaultPageSettings.Landscape = False
+            Imprimante.DefaultPageSettings.Landscape = False
         Else
-            Imprimante.PrinterSettings.DefaultPageSettings.Landscape = True
+            Imprimante.DefaultPageSettings.Landscape = True
         End If
 
         ' If the paper cannot be prepared, nothing prints.
@@ -512,6 +512,7 @@ Friend Class FrmCBarres
                     mRect.Y = mRect.Y + PositVerti
                     MyFont2 = TrouveFonte(e.Graphics, ctlCB.EtiquetteImpr.TexteHaut, MyFont, mRect.Size)
                     e.Graphics.DrawString(ctlCB.EtiquetteImpr.TexteHaut, MyFont2, System.Drawing.Brushes.Black, mRect, F)
+                    MyFont2.Dispose()
                 End If
                 ' A zero-width image means no barcode is drawn on this label.
                 If ctlCB.EtiquetteImpr.DessinCB.Width <> 0 Then
@@ -526,6 +527,7 @@ Friend Class FrmCBarres
                     mRect.Y = mRect.Y + PositVerti
                     MyFont2 = TrouveFonte(e.Graphics, ctlCB.EtiquetteImpr.TexteBas, MyFont, mRect.Size)
                     e.Graphics.DrawString(ctlCB.EtiquetteImpr.TexteBas, MyFont2, System.Drawing.Brushes.Black, mRect, F)
+                    MyFont2.Dispose()
                 End If
 
                 iNBCopieImprimee += 1
@@ -546,6 +548,7 @@ Friend Class FrmCBarres
         ' last full line.
         iLignEtiq = 1
         PositVerti = MargeHauteChoisie
+        MyFont.Dispose()
     End Sub
     '================================================================================================================
 

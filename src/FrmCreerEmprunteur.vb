@@ -81,6 +81,7 @@ Public Class FrmCreerEmprunteur
 			NumDElem = 1
 			Dim frm As New FrmDElem
 			frm.ShowDialog()
+			frm.Dispose()
 			RemplirCbo("services", "id_service", "", CboService, True, False, True)
 			CboService.SelectedIndex = 0
 		End If

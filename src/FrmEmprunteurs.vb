@@ -221,7 +221,7 @@ Friend Class FrmEmprunteurs
             Case Else
 
                 ' Reloads the detail fields when they no longer match the selected grid row.
-                If C1FGDesti.Row > 1 Then
+                If C1FGDesti.Row > 0 Then
                     If TxtEmpr0.Text <> C1FGDesti.Item(C1FGDesti.Row, 0) Then AfficheSelection()
                 End If
 

@@ -323,6 +323,7 @@ Partial Friend Class FrmGestionPrets
             Dim objSortie As New FrmSortiePiecesPret
             objSortie.ShowDialog()
             If bLignesVisible Then
+                strPretChoisi = ""
                 RemplirLignesPret()
             End If
         Else

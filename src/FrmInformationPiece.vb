@@ -139,7 +139,7 @@ Friend Class FrmInformationPiece
 		Dim i As Integer
 		Dim Etat As String
 
-        ' Any error here ends the method silently, so a grid can be left partly filled.
+        ' Any error here ends the method with its message, so a grid can be left partly filled.
         Try
             ' Newest requested return dates come first, and ties keep loan and line order.
             OuvrirDataSet("select prets.num_pr,nl_pr,id_empr,lignes_prets.etat,id_etat,eta_id_etat,dd_pr_dem,dr_pr_dem," & "dd_pr_reel,dr_pr_reel,comdep,comret from lignes_prets,prets " & "where prets.num_pr=lignes_prets.num_pr and id_piece=" & FcStr(TxtPieces0.Text) & " order by dr_pr_dem desc,prets.num_pr,nl_pr", res)
@@ -175,6 +175,7 @@ Friend Class FrmInformationPiece
             End If
             res.Dispose()
         Catch ex As Exception
+            Obj_Res_AlreTor.Message(3, ex.Message)
         End Try
 
     End Sub

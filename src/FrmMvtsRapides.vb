@@ -118,6 +118,7 @@ Friend Class FrmMvtsRapides
 
         If Me.TxtSortie2.Text <> "" Then        'Si le id-pièce est non vide
             If Not AjoutNS() Then Exit Sub      'alors on considère que c'est un ajout
+            Me.TxtSortie2.Text = ""
         Else                                    'sinon, c'est que l'on veut valider
             If Not IsDate(Me.TxtSortie1.Text) Then
                 GoTo Erreur
@@ -297,7 +298,7 @@ Erreur:
         '--vérifie si code barre existe déjà
         If Me.C1FGSorties.Rows.Count > 1 Then
             For Ix = 1 To Me.C1FGSorties.Rows.Count - 1
-                If (C1FGSorties(Ix, 0)).ToString() = Me.TxtSortie2.Text Then
+                If (C1FGSorties(Ix, 0)).ToString() = UCase(Trim(Me.TxtSortie2.Text)) Then
                     Doublon = True
                     Reuss = True
                     ' Moving Ix to the last index ends the For loop after this pass, since the

@@ -34,22 +34,27 @@ Friend Class FrmParametres
 				NumDElem = 2
 				Dim MonForm As New FrmDElem()
 				MonForm.ShowDialog()
+				MonForm.Dispose()
 			Case "P1"
 				NumDElem = 0
 				Dim MonForm As New FrmDElem()
 				MonForm.ShowDialog()
+				MonForm.Dispose()
 			Case "P2"
 				SelectGroupe = True
 				Dim MonForm As New FrmDArboElem()
 				MonForm.ShowDialog()
+				MonForm.Dispose()
 			Case "P3"
 				NumDElem = 1
 				Dim MonForm As New FrmDElem()
 				MonForm.ShowDialog()
+				MonForm.Dispose()
 			Case "P4"
 				NumDElem = 3
 				Dim MonForm As New FrmDElem()
 				MonForm.ShowDialog()
+				MonForm.Dispose()
 		End Select
 	End Sub
 	

@@ -44,9 +44,9 @@ Friend Class FrmPieces
     End Sub
     Private Sub FrmPieces_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
         On Error Resume Next
-        ' During an edit the grid is disabled, so the input being typed is not overwritten by a
-        ' reload.
-        If vgBoolCalcEcrPiece And C1FGPieces1.Enabled Then LecturePieces("")
+        ' No reload during an edit (NumActionEnCours -1 outside one), so the input being typed is not
+        ' overwritten.
+        If vgBoolCalcEcrPiece And NumActionEnCours = -1 Then LecturePieces("")
 
         C1FGPieces1.Select()
 
@@ -147,7 +147,7 @@ Friend Class FrmPieces
         TxtPiece.Text = UCase(TxtPiece.Text)
 
         ' The search value is upper-cased above, matching how identifiers are saved.
-        OuvrirDataSet("select id_piece,id_fp,id_etat from pieces where id_piece=" & FcStr(TxtPiece.Text), rsLocal)
+        OuvrirDataSet("select id_piece,id_fp,id_etat,etatsys from pieces where id_piece=" & FcStr(TxtPiece.Text), rsLocal)
         If (rsLocal.Tables(0).Rows.Count > 0) Then
             If IsDBNull(rsLocal.Tables(0).Rows(0).Item(1)) Then
                 ' Only an active filter is changed to the found piece's family and state. A piece
@@ -173,6 +173,11 @@ Friend Class FrmPieces
                     CboFiltreEtat.Text = rsLocal.Tables(0).Rows(0).Item(2)
                     bChgFiltre = True
                 End If
+            End If
+            ' A piece with etatsys -1 is listed only with the hiding box unticked.
+            If chkFiltre.Checked And rsLocal.Tables(0).Rows(0).Item(3) = -1 Then
+                chkFiltre.Checked = False
+                bChgFiltre = True
             End If
             If bChgFiltre Then LecturePieces("")
 

@@ -10,6 +10,7 @@ Friend Class FrmRetourLignePret
 			Dim f As FrmDElem
 			f = New FrmDElem
 			f.ShowDialog()
+			f.Dispose()
             RemplirCbo("etats", "id_etat", "", CboEtatAvant, True, False, True)
 			' Setting index 0 raises this event again, but the test above skips it, so there is no
 			' loop.
@@ -23,6 +24,7 @@ Friend Class FrmRetourLignePret
 			Dim f As FrmDElem
 			f = New FrmDElem
 			f.ShowDialog()
+			f.Dispose()
             RemplirCbo("etats", "id_etat", "", CboEtatApres, True, False, True)
             CboEtatApres.SelectedIndex = 0
 		End If

@@ -64,8 +64,8 @@ Friend Class FrmRetourPret
 	''' <summary>
 	''' Returns every line still open (etat=1) on the current loan, each in its own transaction. A
 	''' failed line is rolled back and the loop goes on with the next one, so a partial return is
-	''' possible. The loan itself is set to etat=2 only if no line failed; with no open lines at
-	''' all, OK stays True and the loan is still closed.
+	''' possible. The loan itself is set to etat=2 only if no line failed and none is left with
+	''' etat<>2, so lines still in state 0 keep it open, as the close button does.
 	''' </summary>
 	Private Sub ToutRentrer()
 		Dim OK As Boolean = True
@@ -104,7 +104,9 @@ Friend Class FrmRetourPret
 		If OK = False Then
 			Obj_Res_AlreTor.Message(344, "")
 		Else
-			ExecuteSQL("update prets set etat=2 where num_pr=" & FcStr(vgNumPret))
+			OuvrirDataSet("select nl_pr from lignes_prets where num_pr=@p0 and etat<>2", LignesPret, vgNumPret)
+			If LignesPret.Tables(0).Rows.Count = 0 Then ExecuteSQL("update prets set etat=2 where num_pr=" & FcStr(vgNumPret))
+			LignesPret.Dispose()
 		End If
 		RemplirLignesPret()
 	End Sub
@@ -232,6 +234,7 @@ Friend Class FrmRetourPret
 							Obj_Res_AlreTor.Message(309, "")
 							' On failure, the grid is not refreshed and keeps its previous
 							' content.
+							FrmRetourLignePret.Dispose()
 							Exit Sub
 						End Try
 					End If

@@ -246,6 +246,7 @@ Friend Class FrmSortiePiecesPret
                         FrmCrea.TlbFonctions.Items(2).Visible = False
                     End If
                     FrmCrea.ShowDialog()
+                    FrmCrea.Dispose()
                     Call AffichePiecesChoix()
                     If C1FGGene.Rows.Count > 1 And vLigPr < C1FGGene.Rows.Count Then
                         C1FGGene.Row = vLigPr
@@ -257,7 +258,7 @@ Friend Class FrmSortiePiecesPret
                     If vLig < C1FGSorties.Rows.Count Then
                         C1FGSorties.Row = vLig
                     Else
-                        If C1FGSorties.Rows.Count > 0 Then
+                        If C1FGSorties.Rows.Count > 1 Then
                             C1FGSorties.Row = 1
                         End If
                     End If

@@ -4,6 +4,8 @@ Module ModuleAD
 
     Public Function ValidateActiveDirectoryLogin(ByVal Domain As String, ByVal Username As String, ByVal Password As String) As Boolean
         Dim success As Boolean = False
+        ' An empty user name or password would bind with the process's own account or anonymously.
+        If Username = "" Or Password = "" Then Return False
         Try
             Using entry As New DirectoryEntry("LDAP://" & Domain, Username, Password)
                 Using Searcher As New DirectorySearcher(entry)

@@ -467,7 +467,7 @@ Friend Class frmPlanning
 
     Private Sub C1FGPrets_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles C1FGPrets.MouseDown
         Dim oDataSet As DataSet
-        If e.Button = MouseButtons.Right And Me.C1FGPrets.Row > 0 Then
+        If e.Button = MouseButtons.Right And Me.C1FGPrets.Row > 1 Then
             ' Column 1 holds the loan number. The loan, its borrower id, the grid and the title
             ' are stored in globals before vgMenuPretComplet becomes the form's context menu.
             vgPret_Info = Me.C1FGPrets.Item(Me.C1FGPrets.Row, 1)

@@ -171,6 +171,35 @@ Public Class TestsGestionPrets
 	End Sub
 
 	<Fact>
+	Public Sub LePanneauDesLignesSeRechargeApresLaModificationDuPret()
+		AjouterPret("T8GN1", "T8G1", Nothing, 0, J, J, J.AddDays(5))
+		AjouterLigne("T8GN1", 1, "T8GA", 0, J, J.AddDays(5))
+		Using Frm As FrmGestionPrets = Ecran(False)
+			Assert.Equal("T8GA", Frm.C1FGLignes(1, 1))
+			' The loan's header is left as it is, and its pieces' dialog deletes the line.
+			Using Minuterie As New Timer With {.Interval = 100}
+				AddHandler Minuterie.Tick,
+					Sub()
+						Dim Entete As FrmCreaPret = Application.OpenForms.OfType(Of FrmCreaPret).FirstOrDefault()
+						Dim Pieces As FrmSortiePiecesPret = Application.OpenForms.OfType(Of FrmSortiePiecesPret).FirstOrDefault()
+						If Entete IsNot Nothing AndAlso Entete.Visible Then
+							Entete.CmdVa1.PerformClick()
+						ElseIf Pieces IsNot Nothing AndAlso Pieces.Visible Then
+							Minuterie.Stop()
+							Pieces.C1FGSorties.Row = 1
+							Pieces.__TlbFonctions_0_Button3.PerformClick()
+							Pieces._TlbLignes_Button1.PerformClick()
+						End If
+					End Sub
+				Minuterie.Start()
+				Frm.TlbPrets_Button3.PerformClick()
+			End Using
+			Assert.Equal(0L, Valeur("select count(*) from lignes_prets where num_pr='T8GN1'"))
+			Assert.Equal(1, Frm.C1FGLignes.Rows.Count)
+		End Using
+	End Sub
+
+	<Fact>
 	Public Sub ImprimerDuMenuDUnePieceDehorsImprimeCetteListe()
 		AjouterPret("T8GR1", "T8G1", Nothing, 1, J, J, J.AddDays(5))
 		AjouterLigne("T8GR1", 1, "T8GA", 1, J, J.AddDays(5))

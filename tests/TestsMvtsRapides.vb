@@ -32,16 +32,20 @@ Public Class TestsMvtsRapides
 			Next
 			Assert.Equal(New Short() {106}, Res.Messages.ToArray())
 			Assert.Equal(4, Frm.C1FGSorties.Rows.Count)
-			' The same barcode typed in small letters reaches the list twice: validating is refused.
-			Frm.TxtSortie2.Text = "cb8mc"
+			' The same barcode typed in small letters and with spaces is the piece already listed.
+			Frm.TxtSortie2.Text = " cb8mc "
 			Frm.cmdAjout.PerformClick()
-			Frm.CmdVA0.PerformClick()
-			Assert.Equal(New Short() {106, 322}, Res.Messages.ToArray())
+			Assert.Equal(4, Frm.C1FGSorties.Rows.Count)
 			Assert.Equal(0L, Valeur("select count(*) from prets where id_empr='T8M1'"))
-
-			Frm.C1FGSorties.Row = 4
+			' A line taken off the list, then listed again.
+			Frm.C1FGSorties.Row = 3
 			Frm._TlbFonctions_Button1.PerformClick()
+			Assert.Equal(3, Frm.C1FGSorties.Rows.Count)
+			Frm.TxtSortie2.Text = "CB8MC"
+			Frm.cmdAjout.PerformClick()
+
 			Frm.CmdVA0.PerformClick()
+			Assert.Equal(New Short() {106}, Res.Messages.ToArray())
 			Assert.True(Frm.IsDisposed)
 		End Using
 		Assert.Equal(Num & "|1", Valeur("select concat_ws('|',num_pr,etat) from prets where id_empr='T8M1'"))

@@ -31,6 +31,16 @@ Public Class TestsRetour
 			Assert.Equal(LireChaine(175), Frm.C1FGLignes(2, 2))
 		End Using
 		Assert.Empty(Res.Messages)
+
+		' A line still planned (state 0) keeps the loan out after everything out came back.
+		PretSorti("T4R4", {"T4RG", "T4RH"})
+		ExecuteSQL("update lignes_prets set etat=0 where num_pr='T4R4' and nl_pr=2")
+		Using Frm As New FrmRetourPret
+			Frm.Show()
+			Frm._TlbFonctions_Button1.PerformClick()
+		End Using
+		Assert.Equal("2,0", Valeur("select string_agg(etat::text,',' order by nl_pr) from lignes_prets where num_pr='T4R4'"))
+		Assert.Equal(1S, Valeur("select etat from prets where num_pr='T4R4'"))
 	End Sub
 
 	<Fact>
