@@ -295,10 +295,12 @@ Erreur:
         Dim Ix As Integer
         Dim Doublon As Boolean = False
 
+        '-- On élimine les caractères superflus pour rendre le select compatible ORACLE ET ACCESS
+        Me.TxtSortie2.Text = UCase(Trim(Me.TxtSortie2.Text))
         '--vérifie si code barre existe déjà
         If Me.C1FGSorties.Rows.Count > 1 Then
             For Ix = 1 To Me.C1FGSorties.Rows.Count - 1
-                If (C1FGSorties(Ix, 0)).ToString() = UCase(Trim(Me.TxtSortie2.Text)) Then
+                If (C1FGSorties(Ix, 0)).ToString() = Me.TxtSortie2.Text Then
                     Doublon = True
                     Reuss = True
                     ' Moving Ix to the last index ends the For loop after this pass, since the
@@ -308,8 +310,6 @@ Erreur:
             Next
         End If
         If Not Doublon Then
-            '-- On élimine les caractères superflus pour rendre le select compatible ORACLE ET ACCESS
-            Me.TxtSortie2.Text = UCase(Trim(Me.TxtSortie2.Text))
             '--vérifie si code barre existe et si la pièce n'est pas déjà en sortie
             OuvrirDataSet("select id_piece,des_piece,id_etat,etatsys from pieces where cbarres=" & FcStr(Me.TxtSortie2.Text), recpiece)
             If recpiece.Tables(0).Rows.Count = 1 Then
