@@ -191,20 +191,18 @@ Friend Class FrmPieces
     End Sub
     Private Sub LecturePieces(ByVal strSelection As String)
         Dim strSelect As String
-        Dim tStrTemp As String
         Dim strOrderBy As String
         Dim iRow As Integer
         Dim strEtat As String
-        Dim sRetour As String
 
-        Dim eVigLueC As CellStyle = C1FGPieces1.Styles(CellStyleEnum.FirstCustomStyle)
-        eVigLueC.ForeColor = Color.Red
-        eVigLueC.BackColor = Color.LightYellow
+        Dim StyleHorsService As CellStyle = C1FGPieces1.Styles(CellStyleEnum.FirstCustomStyle)
+        StyleHorsService.ForeColor = Color.Red
+        StyleHorsService.BackColor = Color.LightYellow
 
 
-        Dim eVigBleuR As CellStyle = C1FGPieces1.Styles(CellStyleEnum.Subtotal0)
-        eVigBleuR.ForeColor = Color.Blue
-        eVigBleuR.BackColor = Color.Linen
+        Dim StyleEnPret As CellStyle = C1FGPieces1.Styles(CellStyleEnum.Subtotal0)
+        StyleEnPret.ForeColor = Color.Blue
+        StyleEnPret.BackColor = Color.Linen
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -264,12 +262,12 @@ Friend Class FrmPieces
 
             ' The tab-separated fields must follow the grid column order captioned in Load. Table
             ' columns 5, 4 and 3 go to grid columns 1, 3 and 4.
-            C1FGPieces1.AddItem(oDataSetPieces.Tables(0).Rows(iRow).Item(0) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(5)) & Chr(9) & strEtat & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(4)) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(3)) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(6)) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(8)) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(1)) & Chr(9) & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(2)))
+            C1FGPieces1.AddItem(oDataSetPieces.Tables(0).Rows(iRow).Item(0) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(5)) & vbTab & strEtat & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(4)) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(3)) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(6)) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(8)) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(1)) & vbTab & AfficheStr(oDataSetPieces.Tables(0).Rows(iRow).Item(2)))
 
             With C1FGPieces1.GetCellRange(C1FGPieces1.Rows.Count - 1, 0, C1FGPieces1.Rows.Count - 1, 8)
                 Select Case oDataSetPieces.Tables(0).Rows(iRow).Item(11)
-                    Case -1 : .Style = eVigLueC
-                    Case 1 : .Style = eVigBleuR
+                    Case -1 : .Style = StyleHorsService
+                    Case 1 : .Style = StyleEnPret
                 End Select
             End With
 
@@ -393,7 +391,7 @@ Friend Class FrmPieces
     Private Sub AffichePrets()
         C1FGPrets.Redraw = False
         Dim rsLocal As DataSet
-        Dim sRetour As String
+        Dim strEtat As String
         Dim iRow As Integer
 
         ' Loans are listed newest first. Column 4 holds the line state code (0 to 3) shown in the
@@ -404,13 +402,13 @@ Friend Class FrmPieces
         If rsLocal.Tables(0).Rows.Count > 0 Then
             For iRow = 0 To (rsLocal.Tables(0).Rows.Count - 1)
                 Select Case rsLocal.Tables(0).Rows(iRow).Item(4)
-                    Case 0 : sRetour = LireChaine(42)
-                    Case 1 : sRetour = LireChaine(159)
-                    Case 2 : sRetour = LireChaine(175)
-                    Case 3 : sRetour = LireChaine(173)
+                    Case 0 : strEtat = LireChaine(42)
+                    Case 1 : strEtat = LireChaine(159)
+                    Case 2 : strEtat = LireChaine(175)
+                    Case 3 : strEtat = LireChaine(173)
                 End Select
 
-                C1FGPrets.AddItem(rsLocal.Tables(0).Rows(iRow).Item(0) & Chr(9) & rsLocal.Tables(0).Rows(iRow).Item(1) & Chr(9) & rsLocal.Tables(0).Rows(iRow).Item(2) & Chr(9) & rsLocal.Tables(0).Rows(iRow).Item(3) & Chr(9) & sRetour)
+                C1FGPrets.AddItem(rsLocal.Tables(0).Rows(iRow).Item(0) & vbTab & rsLocal.Tables(0).Rows(iRow).Item(1) & vbTab & rsLocal.Tables(0).Rows(iRow).Item(2) & vbTab & rsLocal.Tables(0).Rows(iRow).Item(3) & vbTab & strEtat)
             Next iRow
 
             C1FGPrets.AutoSizeCols()
@@ -606,7 +604,6 @@ Sortie:
         Dim Idmag As String
         Dim IdEmpl As String
         Dim strSQL As String
-        Dim iCB As String
         Dim bIncr As Boolean = False
 
         '###########################
