@@ -77,7 +77,7 @@ Partial Class FrmEmprunteurs
 		Me.CmdVA1 = New System.Windows.Forms.Button()
 		Me.CmdVA0 = New System.Windows.Forms.Button()
 		Me.C1FGDesti = New C1.Win.C1FlexGrid.C1FlexGrid()
-		Me.ComDFontionsOpen = New System.Windows.Forms.OpenFileDialog()
+		Me.ComDImageOpen = New System.Windows.Forms.OpenFileDialog()
 		Me.TlbMenuElements.SuspendLayout()
 		Me.FraElements0.SuspendLayout()
 		CType(Me.C1FGPrets, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -637,7 +637,7 @@ Partial Class FrmEmprunteurs
 	Public WithEvents TxtEmpr9 As TextBox
 	Public WithEvents Lbl9 As Label
 	Public WithEvents CmdFicEq0 As Button
-	Public WithEvents ComDFontionsOpen As OpenFileDialog
+	Public WithEvents ComDImageOpen As OpenFileDialog
 	Public WithEvents LblPrets As Label
 	Friend WithEvents C1FGPrets As C1.Win.C1FlexGrid.C1FlexGrid
 End Class

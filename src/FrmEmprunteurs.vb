@@ -137,7 +137,7 @@ Friend Class FrmEmprunteurs
 		Me.Width = Screen.PrimaryScreen.Bounds.Width
     End Sub
     Private Sub AffichePrets()
-        Dim Oconn As DataSet
+        Dim rsPrets As DataSet
         Dim i As Integer
         Dim Etat As String
 
@@ -145,11 +145,11 @@ Friend Class FrmEmprunteurs
         C1FGPrets.Redraw = False
         C1FGPrets.Rows.Count = 1
         ' Only states 0 to 3 have a label. Any other value leaves Etat as set by the previous row.
-        OuvrirDataSet("select num_pr,etat,objet from prets where id_empr=" & FcStr(TxtEmpr0.Text) & " order by dcrea_bs desc", Oconn)
+        OuvrirDataSet("select num_pr,etat,objet from prets where id_empr=" & FcStr(TxtEmpr0.Text) & " order by dcrea_bs desc", rsPrets)
 
-        If Oconn.Tables(0).Rows.Count > 0 Then
-            For i = 0 To Oconn.Tables(0).Rows.Count - 1
-                Select Case Oconn.Tables(0).Rows(i).Item(1)
+        If rsPrets.Tables(0).Rows.Count > 0 Then
+            For i = 0 To rsPrets.Tables(0).Rows.Count - 1
+                Select Case rsPrets.Tables(0).Rows(i).Item(1)
                     Case 0
                         Etat = LireChaine(42)
                     Case 1
@@ -159,11 +159,11 @@ Friend Class FrmEmprunteurs
                     Case 3
                         Etat = LireChaine(173)
                 End Select
-                C1FGPrets.AddItem(Oconn.Tables(0).Rows(i).Item(0) & vbTab & Etat & vbTab & Oconn.Tables(0).Rows(i).Item(2))
+                C1FGPrets.AddItem(rsPrets.Tables(0).Rows(i).Item(0) & vbTab & Etat & vbTab & rsPrets.Tables(0).Rows(i).Item(2))
             Next
             C1FGPrets.AutoSizeCols()
         End If
-        Oconn.Dispose()
+        rsPrets.Dispose()
         C1FGPrets.Redraw = True
     End Sub
 
@@ -308,7 +308,7 @@ Friend Class FrmEmprunteurs
     ''' On right click the globals are set before the menu opens. The menu is attached to the whole
     ''' form.
     ''' </summary>
-    Private Sub C1FGDesti_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles C1FGDesti.MouseDown
+    Private Sub C1FGDesti_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles C1FGDesti.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right And C1FGDesti.Row > 0 Then
             vgIdElem_Info = C1FGDesti.Item(C1FGDesti.Row, 0)
             vgC1FGPrGrid = C1FGDesti
@@ -514,8 +514,8 @@ L1:
         ' Setting index 0 raises this event again without reopening the editor.
         If CboService.SelectedIndex = 1 Then
             NumDElem = 1
-            Dim Adef As New FrmDElem
-            Adef.ShowDialog()
+            Dim frmD As New FrmDElem
+            frmD.ShowDialog()
             RemplirCbo("services", "id_service", "", CboService, True, False, True)
             CboService.SelectedIndex = 0
 
@@ -524,17 +524,17 @@ L1:
 
     Private Sub CmdFicEq0_Click(sender As Object, e As EventArgs) Handles CmdFicEq0.Click
 
-        ComDFontionsOpen.FileName = TxtEmpr9.Text
-        ComDFontionsOpen.Title = LireChaine(58)
-        ComDFontionsOpen.Filter = LireChaine(59)
-        ComDFontionsOpen.FilterIndex = 1
+        ComDImageOpen.FileName = TxtEmpr9.Text
+        ComDImageOpen.Title = LireChaine(58)
+        ComDImageOpen.Filter = LireChaine(59)
+        ComDImageOpen.FilterIndex = 1
 
         Try
 
-            ComDFontionsOpen.ShowDialog()
+            ComDImageOpen.ShowDialog()
 
             ' On cancel, FileName keeps the value preset from TxtEmpr9, so the field is unchanged.
-            TxtEmpr9.Text = ComDFontionsOpen.FileName
+            TxtEmpr9.Text = ComDImageOpen.FileName
 
         Catch
 
