@@ -154,7 +154,7 @@ Partial Friend Class FrmGestionPrets
                 strEtat = strEtat & ")"
             End If
         End If
-        Dim bEtat As String
+        Dim strLblEtat As String
 
         Dim strReq As String
 
@@ -179,18 +179,18 @@ Partial Friend Class FrmGestionPrets
             For i = 0 To rsPrets.Tables(0).Rows.Count - 1
                 Select Case rsPrets.Tables(0).Rows(i).Item(2)
                     Case 0
-                        bEtat = LireChaine(42)
+                        strLblEtat = LireChaine(42)
                     Case 1
-                        bEtat = LireChaine(159)
+                        strLblEtat = LireChaine(159)
                     Case 2
-                        bEtat = LireChaine(175)
+                        strLblEtat = LireChaine(175)
                     Case 3
-                        bEtat = LireChaine(173)
+                        strLblEtat = LireChaine(173)
                 End Select
                 ' Column layout: 0 selection flag, 1 creation date, 2 borrower and description, 3
                 ' state text, 4 loan number, 5 project, 6 priority, 7 and 8 requested start and
                 ' return dates. The loan number in column 4 is the key every action reads.
-                C1FGPrets.AddItem((False) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(0)) & vbTab & rsPrets.Tables(0).Rows(i).Item(1) & " - " & AfficheStr(rsPrets.Tables(0).Rows(i).Item(9)) & vbTab & bEtat & vbTab & rsPrets.Tables(0).Rows(i).Item(3) & vbTab & AfficheStr(rsPrets.Tables(0).Rows(i).Item(4)) & vbTab & rsPrets.Tables(0).Rows(i).Item(5) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(6)) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(7)))
+                C1FGPrets.AddItem((False) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(0)) & vbTab & rsPrets.Tables(0).Rows(i).Item(1) & " - " & AfficheStr(rsPrets.Tables(0).Rows(i).Item(9)) & vbTab & strLblEtat & vbTab & rsPrets.Tables(0).Rows(i).Item(3) & vbTab & AfficheStr(rsPrets.Tables(0).Rows(i).Item(4)) & vbTab & rsPrets.Tables(0).Rows(i).Item(5) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(6)) & vbTab & AfficheDate(0, rsPrets.Tables(0).Rows(i).Item(7)))
                 C1FGPrets(C1FGPrets.Rows.Count - 1, 9) = AfficheStr(rsPrets.Tables(0).Rows(i).Item(8))
                 ' Column 10 is hidden and keeps the raw id_empr, which the actions pass on as
                 ' vgIdElem.
@@ -410,7 +410,6 @@ Partial Friend Class FrmGestionPrets
     End Sub
 
     Private Sub TlbFonctions_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbFonctions_Button1.Click
-        Dim Button As System.Windows.Forms.ToolStripItem = CType(eventSender, ToolStripItem)
         Dim menuLigne As FrmCreaSortiePret
         Dim EtatPret As Short
 
@@ -468,7 +467,7 @@ Partial Friend Class FrmGestionPrets
         Dim Modif As Boolean
         ' The index counts the separators too, so the buttons sit at the even positions 0 to 20.
         ' These cases must match the positions passed to InitToolStrip in the Load handler.
-        Select Case CType(eventSender, ToolStripItem).Owner.Items.IndexOf(Button)
+        Select Case Button.Owner.Items.IndexOf(Button)
             Case 0
                 vgActionPret = 0
                 ' RetourValide is preset so that the follow-up steps run only if the dialog leaves
@@ -757,9 +756,9 @@ Partial Friend Class FrmGestionPrets
     Private Sub ToutSortir()
         ' Objectif: sélectionner toutes les lignes non encore sorties du prêt
         '           sélectionné
-        Dim IdMagasin As String = ""
-        Dim CodeAdrDep As String = ""
-        Dim CodeAdrRet As String = ""
+        Dim IdEtat As String = ""
+        Dim ComDep As String = ""
+        Dim ComRet As String = ""
         Dim i As Integer
         Dim rs As DataSet
         Dim IdElem As String
@@ -770,7 +769,7 @@ Partial Friend Class FrmGestionPrets
         IdElem = C1FGPrets(C1FGPrets.Row, 10)
         OuvrirDataSet("select nl_pr,id_piece,comdep,comret,id_etat,dr_pr_dem from lignes_prets where num_pr=" & FcStr(vgNumPret) & " and etat=0", rs)
         For i = 0 To rs.Tables(0).Rows.Count - 1
-            IdMagasin = "" : CodeAdrDep = "" : CodeAdrRet = ""
+            IdEtat = "" : ComDep = "" : ComRet = ""
             ' The movement dates are set before the availability check for each line: today for
             ' the start, and the line's requested return date for the return.
             vgDateDepMvt = Today
@@ -780,17 +779,17 @@ Partial Friend Class FrmGestionPrets
             If ControleDisponibilite(rs.Tables(0).Rows(i).Item(1)) = 1 Then
                 Try
                     If IsDBNull(rs.Tables(0).Rows(i).Item(2)) = False Then
-                        CodeAdrDep = rs.Tables(0).Rows(i).Item(2)
+                        ComDep = rs.Tables(0).Rows(i).Item(2)
                     End If
                     If IsDBNull(rs.Tables(0).Rows(i).Item(3)) = False Then
-                        CodeAdrRet = rs.Tables(0).Rows(i).Item(3)
+                        ComRet = rs.Tables(0).Rows(i).Item(3)
                     End If
                     If IsDBNull(rs.Tables(0).Rows(i).Item(4)) = False Then
-                        IdMagasin = rs.Tables(0).Rows(i).Item(4)
+                        IdEtat = rs.Tables(0).Rows(i).Item(4)
                     End If
 
                     vgTransaction = vgConnexion.BeginTransaction
-                    SortirPieceMagAdr(rs.Tables(0).Rows(i).Item(1), Today, IdElem, IdMagasin, CodeAdrDep, CodeAdrRet)
+                    SortirPieceMagAdr(rs.Tables(0).Rows(i).Item(1), Today, IdElem, IdEtat, ComDep, ComRet)
 
                     ' A released line moves to state 1 and gets today as its actual start date.
                     ExecuteSQL("update lignes_prets set etat=1,dd_pr_reel=" & FcDate(1, Today) & " where num_pr=" & FcStr(vgNumPret) & " and nl_pr=" & rs.Tables(0).Rows(i).Item(0))
