@@ -86,7 +86,7 @@ Friend Class FrmMvtsRapides
         Me.chkFermer.Text = LireChaine(383) 'Fermer à la validation
 
         '-- Textes par défaut
-        Me.TxtSortie1.Text = AfficheDate(CByte(0), Today)
+        Me.TxtSortie1.Text = AfficheDate(0, Today)
         Me.LblMess.Text = ""
 
         '-- Grille de sortie
@@ -496,7 +496,6 @@ Erreur:
         Me.TxtRetour0.Text = UCase(Trim(Me.TxtRetour0.Text))
         Dim Reuss As Boolean = False
         Dim recpiece As DataSet
-        Dim CodeBarres As String
         Dim IdPiece As String
         Dim Titre As String
         Dim Ix As Integer
@@ -524,12 +523,10 @@ Erreur:
                     Obj_Res_AlreTor.Message(326, "")
                     Reuss = False
                 Else
-                    ' CodeBarres receives id_piece, not the barcode; the loan-line lookup and grid
-                    ' column 1 rely on that.
-                    CodeBarres = recpiece.Tables(0).Rows(0).Item(1)
+                    IdPiece = recpiece.Tables(0).Rows(0).Item(1)
                     Titre = recpiece.Tables(0).Rows(0).Item(2)
                     recpiece.Dispose()
-                    OuvrirDataSet("select num_pr,nl_pr from lignes_prets where id_piece=" & FcStr(CodeBarres) & " and etat=1", recpiece)
+                    OuvrirDataSet("select num_pr,nl_pr from lignes_prets where id_piece=" & FcStr(IdPiece) & " and etat=1", recpiece)
                     ' No open line, or more than one, for the piece gives message 327 and adds no
                     ' row.
                     If recpiece.Tables(0).Rows.Count = 1 Then
@@ -537,7 +534,7 @@ Erreur:
                         NLpret = recpiece.Tables(0).Rows(0).Item(1)
                         recpiece.Dispose()
                         OuvrirDataSet("select id_empr from prets where num_pr=" & FcStr(Numpret), recpiece)
-                        Me.C1FGRetours.AddItem(Me.TxtRetour0.Text & vbTab & CodeBarres & vbTab & Titre & vbTab & recpiece.Tables(0).Rows(0).Item(0) & vbTab & Numpret & vbTab & NLpret)
+                        Me.C1FGRetours.AddItem(Me.TxtRetour0.Text & vbTab & IdPiece & vbTab & Titre & vbTab & recpiece.Tables(0).Rows(0).Item(0) & vbTab & Numpret & vbTab & NLpret)
                         Reuss = True
                         Me.C1FGRetours.AutoSizeCols()
                     Else
