@@ -145,7 +145,7 @@ Friend Class FrmSortiePiecesPret
                     Case 1
                         strLblEtat = LireChaine(107)
                 End Select
-                C1FGGene.AddItem(dsChoix.Tables(0).Rows(iCpt).Item(0) & Chr(9) & strLblEtat & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(2) & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(7) & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(3) & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(4) & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(5) & Chr(9) & dsChoix.Tables(0).Rows(iCpt).Item(6))
+                C1FGGene.AddItem(dsChoix.Tables(0).Rows(iCpt).Item(0) & vbTab & strLblEtat & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(2) & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(7) & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(3) & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(4) & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(5) & vbTab & dsChoix.Tables(0).Rows(iCpt).Item(6))
 
             Next iCpt
             C1FGGene.AutoSizeCols()
@@ -174,7 +174,7 @@ Friend Class FrmSortiePiecesPret
             End Select
             ' Column 0 is nl_pr and column 1 id_piece; the edit, delete and context-menu handlers
             ' read them by index.
-            C1FGSorties.AddItem(dsSorties.Tables(0).Rows(iCpt).Item(0) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(1)) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(2)) & Chr(9) & StrLblEtat & Chr(9) & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(4)) & Chr(9) & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(5)) & Chr(9) & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(6)) & Chr(9) & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(7)) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(8)) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(9)) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(10)) & Chr(9) & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(11)))
+            C1FGSorties.AddItem(dsSorties.Tables(0).Rows(iCpt).Item(0) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(1)) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(2)) & vbTab & StrLblEtat & vbTab & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(4)) & vbTab & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(5)) & vbTab & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(6)) & vbTab & AfficheDate(0, dsSorties.Tables(0).Rows(iCpt).Item(7)) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(8)) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(9)) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(10)) & vbTab & AfficheStr(dsSorties.Tables(0).Rows(iCpt).Item(11)))
 
         Next iCpt
         dsSorties.Dispose()
@@ -349,7 +349,6 @@ Friend Class FrmSortiePiecesPret
     End Function
     Private Sub TlbLignes_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
         Handles _TlbLignes_Button1.Click
-        Dim Btn As System.Windows.Forms.ToolStripItem = eventSender
 
         ' Gives the global back the value it had when this form loaded.
         vgIdElem = strLocalIdElem
@@ -416,9 +415,9 @@ Friend Class FrmSortiePiecesPret
         Dim iNLPret As Short
         Dim iCdtElem As Short
         Dim strDate As String
-        Dim strIdElem As String
+        Dim strIdEtat As String
 
-        strIdElem = CStr(C1FGGene.Item(C1FGGene.Row, 5))
+        strIdEtat = CStr(C1FGGene.Item(C1FGGene.Row, 5))
 
         If numQte = 0 Then
             iCdtElem = 0
@@ -445,9 +444,9 @@ Friend Class FrmSortiePiecesPret
         vgTransaction = vgConnexion.BeginTransaction
         Try
             ' Values are positional, so they must follow the column order of lignes_prets.
-            ExecuteSQL("insert into lignes_prets values(" & FcStr(vgNumPret) & "," & iNLPret & "," & FcStr(vgIdPiece) & "," & FcStr(strIdElem) & ",null," & iCdtElem & "," & FcDate(1, vDateDepartDem) & "," & strDate & "," & FcDate(1, vDateRetourDem) & ",null,null,null)")
+            ExecuteSQL("insert into lignes_prets values(" & FcStr(vgNumPret) & "," & iNLPret & "," & FcStr(vgIdPiece) & "," & FcStr(strIdEtat) & ",null," & iCdtElem & "," & FcDate(1, vDateDepartDem) & "," & strDate & "," & FcDate(1, vDateRetourDem) & ",null,null,null)")
             If iCdtElem = 1 Then
-                Call SortirPieceMagAdr(vgIdPiece, DateSortie, strLocalIdElem, strIdElem, "", "")
+                Call SortirPieceMagAdr(vgIdPiece, DateSortie, strLocalIdElem, strIdEtat, "", "")
             End If
             vgTransaction.Commit()
             SortiePieceSurPret = True
@@ -465,7 +464,6 @@ Friend Class FrmSortiePiecesPret
     ''' </summary>
     Private Sub __TlbFonctions_2_Button1_Click(sender As Object, e As EventArgs) _
         Handles __TlbFonctions_2_Button1.Click
-        Dim Btn As System.Windows.Forms.ToolStripItem = sender
         Dim dsChercherPiece As DataSet
         Dim strLblEtat As String
 
@@ -483,7 +481,7 @@ Friend Class FrmSortiePiecesPret
                     strLblEtat = ""
             End Select
             If strLblEtat <> "" Then
-                C1FGGene.AddItem(vgIdPiece_Info & Chr(9) & strLblEtat & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(1)) & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(6)) & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(2)) & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(3)) & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(4)) & Chr(9) & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(5)))
+                C1FGGene.AddItem(vgIdPiece_Info & vbTab & strLblEtat & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(1)) & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(6)) & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(2)) & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(3)) & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(4)) & vbTab & AfficheStr(dsChercherPiece.Tables(0).Rows(0).Item(5)))
                 C1FGGene.Row = C1FGGene.Rows.Count - 1
                 Call C1FGGene.ShowCell(C1FGGene.Row, 0)
             Else
