@@ -59,7 +59,7 @@ Friend Class FrmCBarres
     '********************************************************************************************************
     Private Sub RemplirC1FGEmpr()
         Dim strSQL, strFiltreService As String
-        Dim Dset As DataSet
+        Dim DSEmpr As DataSet
         Dim i As Integer
 
         Me.Cursor = Cursors.WaitCursor
@@ -72,19 +72,19 @@ Friend Class FrmCBarres
         End If
 
         strSQL = "select id_empr,id_service,des_elem from emprunteurs" & strFiltreService & " order by id_empr"
-        OuvrirDataSet(strSQL, Dset)
+        OuvrirDataSet(strSQL, DSEmpr)
 
         ' Keeps only the fixed header row before refilling.
         C1FGPieces.Rows.Count = 1
 
-        For i = 0 To Dset.Tables(0).Rows.Count - 1
-            Me.C1FGPieces.AddItem(Dset.Tables(0).Rows(i).Item(0) & Chr(9) &
-                                  Dset.Tables(0).Rows(i).Item(1) & Chr(9) &
-                                  Dset.Tables(0).Rows(i).Item(2) & Chr(9) &
+        For i = 0 To DSEmpr.Tables(0).Rows.Count - 1
+            Me.C1FGPieces.AddItem(DSEmpr.Tables(0).Rows(i).Item(0) & vbTab &
+                                  DSEmpr.Tables(0).Rows(i).Item(1) & vbTab &
+                                  DSEmpr.Tables(0).Rows(i).Item(2) & vbTab &
                                   "1")
         Next
 
-        Dset.Dispose()
+        DSEmpr.Dispose()
 
         Me.C1FGPieces.AutoSizeCols()
         Me.Cursor = Cursors.Default
@@ -92,15 +92,15 @@ Friend Class FrmCBarres
     End Sub
 
     Public Sub Prechargement()
-        Dim DataSet1 As DataSet
+        Dim DSModeles As DataSet
         Dim i As Integer
 
-        OuvrirDataSet("select id_modcb from mod_cb order by rg_mod", DataSet1)
+        OuvrirDataSet("select id_modcb from mod_cb order by rg_mod", DSModeles)
 
-        For i = 0 To DataSet1.Tables(0).Rows.Count - 1
-            Me.CboModeles.Items.Add(DataSet1.Tables(0).Rows(i).Item(0))
+        For i = 0 To DSModeles.Tables(0).Rows.Count - 1
+            Me.CboModeles.Items.Add(DSModeles.Tables(0).Rows(i).Item(0))
         Next
-        DataSet1.Dispose()
+        DSModeles.Dispose()
 
         ' Without a label model the form cannot print, so RetourValide is cleared and the print
         ' handler is never attached.
@@ -185,7 +185,7 @@ Friend Class FrmCBarres
     '                                Remplir le grid des pièces
     '********************************************************************************************************
     Private Sub RemplirC1FGPieces()
-        Dim DSet1 As DataSet
+        Dim DSPieces As DataSet
         Dim strSQL, StrFiltreFamille As String
 
         If AffichageNumUn Then Exit Sub
@@ -202,12 +202,12 @@ Friend Class FrmCBarres
         strSQL = "select id_piece,cbarres,des_piece,1,idmag,idempl,ref_fab,id_etat from pieces" &
                         " where etatsys<>-1" & StrFiltreFamille & " order by id_piece"
 
-        OuvrirDataSet(strSQL, DSet1)
+        OuvrirDataSet(strSQL, DSPieces)
 
         C1FGPieces.Cols(1).Caption = LireChaine(121)
         ' Column 3 is loaded as numeric, matching the Int16 type the designer sets on it.
-        RemplirC1FG_DS(C1FGPieces, DSet1, 1, 0, 8, New Short() {0, 1, 2, 3, 4, 5, 6, 7}, New Char() {"T"c, "T"c, "T"c, "N"c, "T"c, "T"c, "T"c, "T"c}, True)
-        DSet1.Dispose()
+        RemplirC1FG_DS(C1FGPieces, DSPieces, 1, 0, 8, New Short() {0, 1, 2, 3, 4, 5, 6, 7}, New Char() {"T"c, "T"c, "T"c, "N"c, "T"c, "T"c, "T"c, "T"c}, True)
+        DSPieces.Dispose()
         System.Windows.Forms.Cursor.Current = Cursors.Default
 
     End Sub
@@ -233,7 +233,6 @@ Friend Class FrmCBarres
                                FEnr.TxtTaches28.Text & vbTab & FEnr.TxtTaches29.Text & vbTab &
                                FEnr.TxtTaches30.Text & vbTab & FEnr.TxtTaches31.Text & vbTab & FEnr.TxtTaches32.Text & vbTab & FEnr.TxtTaches33.Text)
                 End If
-                FEnr.Dispose()
                 FEnr.Dispose()
 
             Case 2
@@ -333,15 +332,15 @@ Friend Class FrmCBarres
     '                                Impression des codes barres
     '********************************************************************************************************
     Private Sub ImpCB(ByVal iNbEtiquettesVide As Short)
-        Dim DSet1 As DataSet
+        Dim DSModele As DataSet
         Dim i, j As Short
 
-        OuvrirDataSet("select * from mod_cb where id_modcb=" & FcStr(CboModeles.Text), DSet1)
+        OuvrirDataSet("select * from mod_cb where id_modcb=" & FcStr(CboModeles.Text), DSModele)
 
         ' The paper name is set from the model only when the printer's current paper is custom;
         ' value 3 leaves it unchanged.
         If Imprimante.PrinterSettings.DefaultPageSettings.PaperSize.Kind = PaperKind.Custom Then
-            Select Case DSet1.Tables(0).Rows(0).Item(3)
+            Select Case DSModele.Tables(0).Rows(0).Item(3)
                 Case 0 : Imprimante.PrinterSettings.DefaultPageSettings.PaperSize.PaperName = "A5"
                 Case 1 : Imprimante.PrinterSettings.DefaultPageSettings.PaperSize.PaperName = "A4"
                 Case 2 : Imprimante.PrinterSettings.DefaultPageSettings.PaperSize.PaperName = "A3"
@@ -349,30 +348,30 @@ Friend Class FrmCBarres
             End Select
         End If
         ' Column 4 at 0 means portrait; any other value means landscape.
-        If DSet1.Tables(0).Rows(0).Item(4) = 0 Then
+        If DSModele.Tables(0).Rows(0).Item(4) = 0 Then
             Imprimante.DefaultPageSettings.Landscape = False
         Else
             Imprimante.DefaultPageSettings.Landscape = True
         End If
 
         ' If the paper cannot be prepared, nothing prints.
-        If Not (PreparePapier(DSet1)) Then
-            DSet1.Dispose()
+        If Not PreparePapier(DSModele) Then
+            DSModele.Dispose()
             Exit Sub
         End If
 
-        ctlCB.Codification = DSet1.Tables(0).Rows(0)(2)
-        ctlCB.LargeurEtiquette = DSet1.Tables(0).Rows(0)(7)
-        ctlCB.HauteurEtiquette = DSet1.Tables(0).Rows(0)(8)
-        ctlCB.HauteurBarre = DSet1.Tables(0).Rows(0)(13)
+        ctlCB.Codification = DSModele.Tables(0).Rows(0)(2)
+        ctlCB.LargeurEtiquette = DSModele.Tables(0).Rows(0)(7)
+        ctlCB.HauteurEtiquette = DSModele.Tables(0).Rows(0)(8)
+        ctlCB.HauteurBarre = DSModele.Tables(0).Rows(0)(13)
 
         If iNatureDesCB = 0 Then
-            ctlCB.VoirBarres = DSet1.Tables(0).Rows(0)(14)
-            ctlCB.VoirTxtCodifie = DSet1.Tables(0).Rows(0)(15)
-            ctlCB.VoirIdentifiant = DSet1.Tables(0).Rows(0)(16)
-            ctlCB.VoirDesignation = DSet1.Tables(0).Rows(0)(17)
-            ctlCB.VoirRefFabriquant = DSet1.Tables(0).Rows(0)(18)
-            ctlCB.VoirAdresse = DSet1.Tables(0).Rows(0)(19)
+            ctlCB.VoirBarres = DSModele.Tables(0).Rows(0)(14)
+            ctlCB.VoirTxtCodifie = DSModele.Tables(0).Rows(0)(15)
+            ctlCB.VoirIdentifiant = DSModele.Tables(0).Rows(0)(16)
+            ctlCB.VoirDesignation = DSModele.Tables(0).Rows(0)(17)
+            ctlCB.VoirRefFabriquant = DSModele.Tables(0).Rows(0)(18)
+            ctlCB.VoirAdresse = DSModele.Tables(0).Rows(0)(19)
 
         Else
             ' Borrower labels ignore the model's display settings in columns 14 to 19 and use
@@ -443,7 +442,7 @@ Friend Class FrmCBarres
             Obj_Res_AlreTor.Message(3, ex.Message)
         End Try
 
-        DSet1.Dispose()
+        DSModele.Dispose()
     End Sub
 
     '********************************************************************************************************
@@ -603,7 +602,7 @@ Friend Class FrmCBarres
         Me.TlbFonctions.Top = Me.C1FGPieces.Top + Me.C1FGPieces.Height + 2
     End Sub
 
-    Private Sub CboEmpr_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboService.SelectedIndexChanged
+    Private Sub CboService_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboService.SelectedIndexChanged
         RemplirC1FGEmpr()
     End Sub
 End Class
