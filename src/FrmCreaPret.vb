@@ -122,7 +122,7 @@ Friend Class FrmCreaPret
 
   Private Sub FrmCreaBS_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-    Dim DataSet_Vc As DataSet
+    Dim DSPret As DataSet
 
 
     Obj_Res_AlreTor.InitBouton(CmdVa0, 2, 0, 0)
@@ -182,25 +182,25 @@ Friend Class FrmCreaPret
 
       TxtMoDop0.Text = vgNumPret
 
-      OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgNumPret), DataSet_Vc)
+      OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgNumPret), DSPret)
 
-      If IsDBNull(DataSet_Vc.Tables(0).Rows(0).Item(1)) Then
+      If IsDBNull(DSPret.Tables(0).Rows(0).Item(1)) Then
         CboProjet.SelectedIndex = 0
       Else
-        CboProjet.Text = DataSet_Vc.Tables(0).Rows(0).Item(1)
+        CboProjet.Text = DSPret.Tables(0).Rows(0).Item(1)
       End If
 
-      TxtMoDop3.Text = AfficheStr(DataSet_Vc.Tables(0).Rows(0).Item(3))
+      TxtMoDop3.Text = AfficheStr(DSPret.Tables(0).Rows(0).Item(3))
 
-      TxtMoDop4.Text = AfficheNum(4, DataSet_Vc.Tables(0).Rows(0).Item(8))
+      TxtMoDop4.Text = AfficheNum(4, DSPret.Tables(0).Rows(0).Item(8))
 
-      TxtMoDop5.Text = AfficheStr(DataSet_Vc.Tables(0).Rows(0).Item(4))
+      TxtMoDop5.Text = AfficheStr(DSPret.Tables(0).Rows(0).Item(4))
 
-      TxtDate1.Text = AfficheDate(0, DataSet_Vc.Tables(0).Rows(0).Item(5))
-      TxtDate2.Text = AfficheDate(0, DataSet_Vc.Tables(0).Rows(0).Item(6))
-      TxtDate3.Text = AfficheDate(0, DataSet_Vc.Tables(0).Rows(0).Item(7))
+      TxtDate1.Text = AfficheDate(0, DSPret.Tables(0).Rows(0).Item(5))
+      TxtDate2.Text = AfficheDate(0, DSPret.Tables(0).Rows(0).Item(6))
+      TxtDate3.Text = AfficheDate(0, DSPret.Tables(0).Rows(0).Item(7))
 
-      DataSet_Vc.Dispose()
+      DSPret.Dispose()
 
       ' Editing lists every borrower so that an existing borrower who is no longer usable still
       ' appears.
@@ -232,21 +232,21 @@ Friend Class FrmCreaPret
 
   Private Function BSSansSortie() As Boolean
 
-    Dim DataSet_Vc As DataSet
+    Dim DSLignes As DataSet
 
     BSSansSortie = True
 
-    OuvrirDataSet("select sum(etat) from lignes_prets where num_pr=" & FcStr(vgNumPret), DataSet_Vc)
+    OuvrirDataSet("select sum(etat) from lignes_prets where num_pr=" & FcStr(vgNumPret), DSLignes)
 
-    If DataSet_Vc.Tables(0).Rows.Count > 0 Then
-      If Not IsDBNull(DataSet_Vc.Tables(0).Rows(0).Item(0)) Then
-        If DataSet_Vc.Tables(0).Rows(0).Item(0) > 0 Then
+    If DSLignes.Tables(0).Rows.Count > 0 Then
+      If Not IsDBNull(DSLignes.Tables(0).Rows(0).Item(0)) Then
+        If DSLignes.Tables(0).Rows(0).Item(0) > 0 Then
           BSSansSortie = False
         End If
       End If
     End If
 
-    DataSet_Vc.Dispose()
+    DSLignes.Dispose()
 
   End Function
 
@@ -287,8 +287,8 @@ Friend Class FrmCreaPret
 
   Private Sub TextDropList_Empr_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles TextDropList_Empr.Validated
     ' Index 0 is handled like no selection. An empty vgIdElem makes CmdVa0 refuse to save.
-    If CType(TextDropList_Empr, TextDropList.TextDropList).SelectedIndex > 0 Then
-      vgIdElem = CType(TextDropList_Empr, TextDropList.TextDropList).Text
+    If TextDropList_Empr.SelectedIndex > 0 Then
+      vgIdElem = TextDropList_Empr.Text
     Else
       vgIdElem = ""
     End If
@@ -297,7 +297,7 @@ Friend Class FrmCreaPret
 
   Private Sub TextDropList_Empr_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextDropList_Empr.TextChanged
     Dim ds_temp As DataSet
-    If CType(TextDropList_Empr, TextDropList.TextDropList).SelectedIndex > 0 Then
+    If TextDropList_Empr.SelectedIndex > 0 Then
       Try
         OuvrirDataSet("select f_image from emprunteurs where id_empr=" & FcStr(TextDropList_Empr.Text), ds_temp)
         If Not IsDBNull(ds_temp.Tables(0).Rows(0).Item(0)) Then
