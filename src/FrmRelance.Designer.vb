@@ -23,13 +23,13 @@ Partial Class FrmRelance
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TlbRelances = New System.Windows.Forms.ToolStrip()
-        Me._TlbCdes_Button1 = New System.Windows.Forms.ToolStripButton()
-        Me._TlbCdes_Button2 = New System.Windows.Forms.ToolStripSeparator()
-        Me._TlbCdes_Button3 = New System.Windows.Forms.ToolStripButton()
-        Me._TlbCdes_Button4 = New System.Windows.Forms.ToolStripSeparator()
-        Me._TlbCdes_Button5 = New System.Windows.Forms.ToolStripButton()
-        Me._TlbCdes_Button6 = New System.Windows.Forms.ToolStripSeparator()
-        Me._TlbCdes_Button7 = New System.Windows.Forms.ToolStripButton()
+        Me._TlbRelances_Button1 = New System.Windows.Forms.ToolStripButton()
+        Me._TlbRelances_Button2 = New System.Windows.Forms.ToolStripSeparator()
+        Me._TlbRelances_Button3 = New System.Windows.Forms.ToolStripButton()
+        Me._TlbRelances_Button4 = New System.Windows.Forms.ToolStripSeparator()
+        Me._TlbRelances_Button5 = New System.Windows.Forms.ToolStripButton()
+        Me._TlbRelances_Button6 = New System.Windows.Forms.ToolStripSeparator()
+        Me._TlbRelances_Button7 = New System.Windows.Forms.ToolStripButton()
         Me.TxtPret5 = New System.Windows.Forms.TextBox()
         Me.TxtPret1 = New System.Windows.Forms.TextBox()
         Me.TxtPret0 = New System.Windows.Forms.TextBox()
@@ -65,54 +65,54 @@ Partial Class FrmRelance
         'TlbRelances
         '
         Me.TlbRelances.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.TlbRelances.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbCdes_Button1, Me._TlbCdes_Button2, Me._TlbCdes_Button3, Me._TlbCdes_Button4, Me._TlbCdes_Button5, Me._TlbCdes_Button6, Me._TlbCdes_Button7})
+        Me.TlbRelances.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._TlbRelances_Button1, Me._TlbRelances_Button2, Me._TlbRelances_Button3, Me._TlbRelances_Button4, Me._TlbRelances_Button5, Me._TlbRelances_Button6, Me._TlbRelances_Button7})
         Me.TlbRelances.Location = New System.Drawing.Point(0, 0)
         Me.TlbRelances.Name = "TlbRelances"
         Me.TlbRelances.Size = New System.Drawing.Size(703, 25)
         Me.TlbRelances.TabIndex = 18
         '
-        '_TlbCdes_Button1
+        '_TlbRelances_Button1
         '
-        Me._TlbCdes_Button1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me._TlbCdes_Button1.Name = "_TlbCdes_Button1"
-        Me._TlbCdes_Button1.Size = New System.Drawing.Size(23, 22)
-        Me._TlbCdes_Button1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me._TlbRelances_Button1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me._TlbRelances_Button1.Name = "_TlbRelances_Button1"
+        Me._TlbRelances_Button1.Size = New System.Drawing.Size(23, 22)
+        Me._TlbRelances_Button1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        '_TlbCdes_Button2
+        '_TlbRelances_Button2
         '
-        Me._TlbCdes_Button2.Name = "_TlbCdes_Button2"
-        Me._TlbCdes_Button2.Size = New System.Drawing.Size(6, 25)
+        Me._TlbRelances_Button2.Name = "_TlbRelances_Button2"
+        Me._TlbRelances_Button2.Size = New System.Drawing.Size(6, 25)
         '
-        '_TlbCdes_Button3
+        '_TlbRelances_Button3
         '
-        Me._TlbCdes_Button3.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me._TlbCdes_Button3.Name = "_TlbCdes_Button3"
-        Me._TlbCdes_Button3.Size = New System.Drawing.Size(23, 22)
-        Me._TlbCdes_Button3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me._TlbRelances_Button3.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me._TlbRelances_Button3.Name = "_TlbRelances_Button3"
+        Me._TlbRelances_Button3.Size = New System.Drawing.Size(23, 22)
+        Me._TlbRelances_Button3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        '_TlbCdes_Button4
+        '_TlbRelances_Button4
         '
-        Me._TlbCdes_Button4.Name = "_TlbCdes_Button4"
-        Me._TlbCdes_Button4.Size = New System.Drawing.Size(6, 25)
+        Me._TlbRelances_Button4.Name = "_TlbRelances_Button4"
+        Me._TlbRelances_Button4.Size = New System.Drawing.Size(6, 25)
         '
-        '_TlbCdes_Button5
+        '_TlbRelances_Button5
         '
-        Me._TlbCdes_Button5.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me._TlbCdes_Button5.Name = "_TlbCdes_Button5"
-        Me._TlbCdes_Button5.Size = New System.Drawing.Size(23, 22)
-        Me._TlbCdes_Button5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me._TlbRelances_Button5.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me._TlbRelances_Button5.Name = "_TlbRelances_Button5"
+        Me._TlbRelances_Button5.Size = New System.Drawing.Size(23, 22)
+        Me._TlbRelances_Button5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        '_TlbCdes_Button6
+        '_TlbRelances_Button6
         '
-        Me._TlbCdes_Button6.Name = "_TlbCdes_Button6"
-        Me._TlbCdes_Button6.Size = New System.Drawing.Size(6, 25)
+        Me._TlbRelances_Button6.Name = "_TlbRelances_Button6"
+        Me._TlbRelances_Button6.Size = New System.Drawing.Size(6, 25)
         '
-        '_TlbCdes_Button7
+        '_TlbRelances_Button7
         '
-        Me._TlbCdes_Button7.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me._TlbCdes_Button7.Name = "_TlbCdes_Button7"
-        Me._TlbCdes_Button7.Size = New System.Drawing.Size(23, 22)
-        Me._TlbCdes_Button7.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me._TlbRelances_Button7.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me._TlbRelances_Button7.Name = "_TlbRelances_Button7"
+        Me._TlbRelances_Button7.Size = New System.Drawing.Size(23, 22)
+        Me._TlbRelances_Button7.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'TxtPret5
         '
@@ -552,13 +552,13 @@ Partial Class FrmRelance
 
     End Sub
     Public WithEvents TlbRelances As ToolStrip
-    Public WithEvents _TlbCdes_Button1 As ToolStripButton
-    Public WithEvents _TlbCdes_Button2 As ToolStripSeparator
-    Public WithEvents _TlbCdes_Button3 As ToolStripButton
-    Public WithEvents _TlbCdes_Button4 As ToolStripSeparator
-    Public WithEvents _TlbCdes_Button5 As ToolStripButton
-    Public WithEvents _TlbCdes_Button6 As ToolStripSeparator
-    Public WithEvents _TlbCdes_Button7 As ToolStripButton
+    Public WithEvents _TlbRelances_Button1 As ToolStripButton
+    Public WithEvents _TlbRelances_Button2 As ToolStripSeparator
+    Public WithEvents _TlbRelances_Button3 As ToolStripButton
+    Public WithEvents _TlbRelances_Button4 As ToolStripSeparator
+    Public WithEvents _TlbRelances_Button5 As ToolStripButton
+    Public WithEvents _TlbRelances_Button6 As ToolStripSeparator
+    Public WithEvents _TlbRelances_Button7 As ToolStripButton
     Public WithEvents TxtPret5 As TextBox
     Public WithEvents TxtPret1 As TextBox
     Public WithEvents TxtPret0 As TextBox

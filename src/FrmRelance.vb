@@ -17,34 +17,34 @@ Public Class FrmRelance
         lblRel5.Text = LireChaine(362)
         TxtPret0.Text = vgNumPret
         TxtPret2.Text = vgIdElem
-        Dim vgrssvr As DataSet
-        OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgNumPret), vgrssvr)
+        Dim rsPret As DataSet
+        OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgNumPret), rsPret)
         ' This assumes the loan row exists. With zero rows, Rows(0) throws. Columns are read by
         ' position.
-        TxtPret1.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(1))
-        TxtPret3.Text = AfficheNum(4, vgrssvr.Tables(0).Rows(0)(8))
-        TxtPret4.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(3))
-        TxtPret5.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(4))
-        TxtPret6.Text = AfficheDate(0, vgrssvr.Tables(0).Rows(0)(5))
-        TxtPret7.Text = AfficheDate(0, vgrssvr.Tables(0).Rows(0)(6))
-        TxtPret8.Text = AfficheDate(0, vgrssvr.Tables(0).Rows(0)(7))
-        vgrssvr.Dispose()
+        TxtPret1.Text = AfficheStr(rsPret.Tables(0).Rows(0)(1))
+        TxtPret3.Text = AfficheNum(4, rsPret.Tables(0).Rows(0)(8))
+        TxtPret4.Text = AfficheStr(rsPret.Tables(0).Rows(0)(3))
+        TxtPret5.Text = AfficheStr(rsPret.Tables(0).Rows(0)(4))
+        TxtPret6.Text = AfficheDate(0, rsPret.Tables(0).Rows(0)(5))
+        TxtPret7.Text = AfficheDate(0, rsPret.Tables(0).Rows(0)(6))
+        TxtPret8.Text = AfficheDate(0, rsPret.Tables(0).Rows(0)(7))
+        rsPret.Dispose()
         Call AfficheRelances()
     End Sub
 
     Private Sub AfficheRelances()
-        Dim vgrssvr As DataSet
+        Dim rsRelances As DataSet
         ' Newest first, so tab 0 is the latest reminder. Each tab's text is its date, and it is
         ' later parsed back with FcDate to find the row again, so the two date formats must
         ' round-trip.
-        OuvrirDataSet("select dateh from relances where num_pr=" & FcStr(vgNumPret) & " order by dateh desc", vgrssvr)
-        If vgrssvr.Tables(0).Rows.Count > 0 Then
+        OuvrirDataSet("select dateh from relances where num_pr=" & FcStr(vgNumPret) & " order by dateh desc", rsRelances)
+        If rsRelances.Tables(0).Rows.Count > 0 Then
             TabRelances.TabPages.Clear()
             TabRelances.Visible = True
             FraRelance.Visible = True
             Dim i As Integer
-            For i = 0 To vgrssvr.Tables(0).Rows.Count - 1
-                TabRelances.TabPages.Add(AfficheDate(1, vgrssvr.Tables(0).Rows(i)(0)))
+            For i = 0 To rsRelances.Tables(0).Rows.Count - 1
+                TabRelances.TabPages.Add(AfficheDate(1, rsRelances.Tables(0).Rows(i)(0)))
             Next
             TabRelances.SelectedIndex = 0
             ' SelectedIndex may already be 0, and then no SelectedIndexChanged fires, so the frame
@@ -54,10 +54,10 @@ Public Class FrmRelance
             TabRelances.Visible = False
             FraRelance.Visible = False
         End If
-        vgrssvr.Dispose()
+        rsRelances.Dispose()
     End Sub
 
-    Private Sub TlbRelances_Click(sender As Object, e As EventArgs) Handles _TlbCdes_Button1.Click, _TlbCdes_Button3.Click, _TlbCdes_Button5.Click, _TlbCdes_Button7.Click
+    Private Sub TlbRelances_Click(sender As Object, e As EventArgs) Handles _TlbRelances_Button1.Click, _TlbRelances_Button3.Click, _TlbRelances_Button5.Click, _TlbRelances_Button7.Click
         Dim BtnClick As ToolStripItem = CType(sender, ToolStripItem)
         ' The index counts separators too, so the buttons sit at 0, 2, 4 and 6. Moving or adding a
         ' toolbar item changes which case each button runs.
@@ -77,16 +77,16 @@ Public Class FrmRelance
                 If TabRelances.TabCount > 0 Then
                     vgActionPret = 1
                     Dim Consultation As New FrmCreaRelance
-                    Dim vgrssvr As DataSet
-                    OuvrirDataSet("select etatrel from relances where num_pr=" & FcStr(vgNumPret) & " and dateh=" & FcDate(2, TabRelances.SelectedTab.Text), vgrssvr)
+                    Dim rsRelance As DataSet
+                    OuvrirDataSet("select etatrel from relances where num_pr=" & FcStr(vgNumPret) & " and dateh=" & FcDate(2, TabRelances.SelectedTab.Text), rsRelance)
                     ' When etatrel is 1, the reply frame and CmdVa0 are disabled before the dialog
                     ' opens.
-                    If vgrssvr.Tables(0).Rows(0)(0) = 1 Then
+                    If rsRelance.Tables(0).Rows(0)(0) = 1 Then
                         Call Obj_Res_AlreTor.Message(365)
                         Consultation.FraReponse.Enabled = False
                         Consultation.CmdVa0.Enabled = False
                     End If
-                    vgrssvr.Dispose()
+                    rsRelance.Dispose()
                     ' The dialog finds the reminder by this date text.
                     Consultation.TxtRel6.Text = TabRelances.SelectedTab.Text
                     Consultation.ShowDialog()
@@ -117,13 +117,13 @@ Public Class FrmRelance
         ' Any failure, such as no selected tab or no matching row, leaves the frame showing its
         ' previous values without a message.
         On Error GoTo L0
-        Dim vgrssvr As DataSet
-        OuvrirDataSet("select * from relances where num_pr=" & FcStr(vgNumPret) & " and dateh=" & FcDate(2, TabRelances.SelectedTab.Text), vgrssvr)
-        TxtRel1.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(9))
-        TxtRel2.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(6))
-        TxtRel3.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(8))
-        TxtRel5.Text = AfficheStr(vgrssvr.Tables(0).Rows(0)(10))
-        vgrssvr.Dispose()
+        Dim rsRelance As DataSet
+        OuvrirDataSet("select * from relances where num_pr=" & FcStr(vgNumPret) & " and dateh=" & FcDate(2, TabRelances.SelectedTab.Text), rsRelance)
+        TxtRel1.Text = AfficheStr(rsRelance.Tables(0).Rows(0)(9))
+        TxtRel2.Text = AfficheStr(rsRelance.Tables(0).Rows(0)(6))
+        TxtRel3.Text = AfficheStr(rsRelance.Tables(0).Rows(0)(8))
+        TxtRel5.Text = AfficheStr(rsRelance.Tables(0).Rows(0)(10))
+        rsRelance.Dispose()
         Exit Sub
 L0:
     End Sub

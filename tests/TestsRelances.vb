@@ -105,8 +105,8 @@ Public Class TestsRelances
 		vgEmailUtil = ""
 		Dim R As New FrmRelance
 		R.Show()
-		R._TlbCdes_Button1.PerformClick()
-		R._TlbCdes_Button5.PerformClick()
+		R._TlbRelances_Button1.PerformClick()
+		R._TlbRelances_Button5.PerformClick()
 		R.Close()
 		Assert.Equal(New Short() {367, 367}, Res.Messages.ToArray())
 		Assert.Equal(1L, Valeur("select count(*) from relances where num_pr='TREL5'"))
