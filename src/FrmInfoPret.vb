@@ -1,9 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
-Imports System.Data.SqlClient
-Imports C1.Win.C1FlexGrid
 
 Partial Friend Class FrmInfoPret
 	Inherits System.Windows.Forms.Form
@@ -14,9 +11,9 @@ Partial Friend Class FrmInfoPret
 	''' </summary>
 	Private Sub FrmInfoBS_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         
-        Dim RsAna As DataSet
+        Dim rs As DataSet
 		Dim i As Integer
-		Dim X As String
+		Dim strEtat As String
 		
 		
 		With Declarations.Obj_Res_AlreTor
@@ -52,60 +49,60 @@ Partial Friend Class FrmInfoPret
 
         ' Fields are read by position from "select *", so adding or reordering columns in prets
         ' changes what each box shows.
-        OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgPret_Info), RsAna)
+        OuvrirDataSet("select * from prets where num_pr=" & FcStr(vgPret_Info), rs)
 		TxtMoDop0.Text = vgPret_Info
-        TxtMoDop1.Text = AfficheStr(RsAna.Tables(0).Rows(0).Item(2))
-        TxtMoDop3.Text = AfficheStr(RsAna.Tables(0).Rows(0).Item(3))
-        TxtMoDop4.Text = AfficheStr(RsAna.Tables(0).Rows(0).Item(1))
-        TxtMoDop5.Text = AfficheStr(RsAna.Tables(0).Rows(0).Item(4))
-        TxtMoDop6.Text = AfficheNum(4, RsAna.Tables(0).Rows(0).Item(8))
-        TxtMoDop7.Text = AfficheDate(0, RsAna.Tables(0).Rows(0).Item(5))
-        TxtMoDop8.Text = AfficheDate(0, RsAna.Tables(0).Rows(0).Item(6))
-        TxtMoDop9.Text = AfficheDate(0, RsAna.Tables(0).Rows(0).Item(7))
+        TxtMoDop1.Text = AfficheStr(rs.Tables(0).Rows(0).Item(2))
+        TxtMoDop3.Text = AfficheStr(rs.Tables(0).Rows(0).Item(3))
+        TxtMoDop4.Text = AfficheStr(rs.Tables(0).Rows(0).Item(1))
+        TxtMoDop5.Text = AfficheStr(rs.Tables(0).Rows(0).Item(4))
+        TxtMoDop6.Text = AfficheNum(4, rs.Tables(0).Rows(0).Item(8))
+        TxtMoDop7.Text = AfficheDate(0, rs.Tables(0).Rows(0).Item(5))
+        TxtMoDop8.Text = AfficheDate(0, rs.Tables(0).Rows(0).Item(6))
+        TxtMoDop9.Text = AfficheDate(0, rs.Tables(0).Rows(0).Item(7))
 		
 		' Only status codes 0 to 3 set a text; any other value leaves this box as it was.
-		If RsAna.Tables(0).Rows(0).Item(9) = 0 Then
+		If rs.Tables(0).Rows(0).Item(9) = 0 Then
 			TxtMoDop10.Text = Declarations.LireChaine(42)
-		ElseIf RsAna.Tables(0).Rows(0).Item(9) = 1 Then 
+		ElseIf rs.Tables(0).Rows(0).Item(9) = 1 Then 
 			TxtMoDop10.Text = Declarations.LireChaine(159)
-		ElseIf RsAna.Tables(0).Rows(0).Item(9) = 2 Then 
+		ElseIf rs.Tables(0).Rows(0).Item(9) = 2 Then 
 			TxtMoDop10.Text = Declarations.LireChaine(175)
-		ElseIf RsAna.Tables(0).Rows(0).Item(9) = 3 Then 
+		ElseIf rs.Tables(0).Rows(0).Item(9) = 3 Then 
 			TxtMoDop10.Text = Declarations.LireChaine(173)
 		End If
-		RsAna.Dispose()
+		rs.Dispose()
 		
-        OuvrirDataSet("select nl_pr,lignes_prets.id_piece,des_piece,etat,lignes_prets.id_etat,eta_id_etat,comret from lignes_prets,pieces where lignes_prets.id_piece=pieces.id_piece and num_pr=" & Declarations.FcStr(vgPret_Info) & " order by nl_pr", RsAna)
-		For i = 0 To RsAna.Tables(0).Rows.Count - 1
-			' X is not cleared between rows, so a state outside 0 to 3 shows the text of the
+        OuvrirDataSet("select nl_pr,lignes_prets.id_piece,des_piece,etat,lignes_prets.id_etat,eta_id_etat,comret from lignes_prets,pieces where lignes_prets.id_piece=pieces.id_piece and num_pr=" & Declarations.FcStr(vgPret_Info) & " order by nl_pr", rs)
+		For i = 0 To rs.Tables(0).Rows.Count - 1
+			' strEtat is not cleared between rows, so a state outside 0 to 3 shows the text of the
 			' previous row.
-			If RsAna.Tables(0).Rows(i).Item(3) = 0 Then 
-				X = Declarations.LireChaine(42)
-			ElseIf RsAna.Tables(0).Rows(i).Item(3) = 1 Then 
-				X = Declarations.LireChaine(159)
-			ElseIf RsAna.Tables(0).Rows(i).Item(3) = 2 Then 
-				X = Declarations.LireChaine(175)
-			ElseIf RsAna.Tables(0).Rows(i).Item(3) = 3 Then 
-				X = Declarations.LireChaine(173)
+			If rs.Tables(0).Rows(i).Item(3) = 0 Then 
+				strEtat = Declarations.LireChaine(42)
+			ElseIf rs.Tables(0).Rows(i).Item(3) = 1 Then 
+				strEtat = Declarations.LireChaine(159)
+			ElseIf rs.Tables(0).Rows(i).Item(3) = 2 Then 
+				strEtat = Declarations.LireChaine(175)
+			ElseIf rs.Tables(0).Rows(i).Item(3) = 3 Then 
+				strEtat = Declarations.LireChaine(173)
 			End If
 			' The seven tab-separated values must follow the order of the captions set above and
 			' of the select list.
-			C1FGLignes.AddItem(RsAna.Tables(0).Rows(i).Item(0) & vbTab & _
-															AfficheStr(RsAna.Tables(0).Rows(i).Item(1)) & vbTab & _
-															AfficheStr(RsAna.Tables(0).Rows(i).Item(2)) & vbTab & X & vbTab & _
-															AfficheStr(RsAna.Tables(0).Rows(i).Item(4)) & vbTab & _
-															AfficheStr(RsAna.Tables(0).Rows(i).Item(5)) & vbTab & _
-															AfficheStr(RsAna.Tables(0).Rows(i).Item(6)))
+			C1FGLignes.AddItem(rs.Tables(0).Rows(i).Item(0) & vbTab & _
+															AfficheStr(rs.Tables(0).Rows(i).Item(1)) & vbTab & _
+															AfficheStr(rs.Tables(0).Rows(i).Item(2)) & vbTab & strEtat & vbTab & _
+															AfficheStr(rs.Tables(0).Rows(i).Item(4)) & vbTab & _
+															AfficheStr(rs.Tables(0).Rows(i).Item(5)) & vbTab & _
+															AfficheStr(rs.Tables(0).Rows(i).Item(6)))
 		Next 
-        RsAna.Dispose()
+        rs.Dispose()
         C1FGLignes.AutoSizeCols()
 		
-        OuvrirDataSet("select date_ev,id_piece,objet from mvts_pieces where numpr=" & Declarations.FcStr(vgPret_Info) & " order by date_ev desc", RsAna)
+        OuvrirDataSet("select date_ev,id_piece,objet from mvts_pieces where numpr=" & Declarations.FcStr(vgPret_Info) & " order by date_ev desc", rs)
         ' With no movements, the history grid keeps only its header row.
-        If RsAna.Tables(0).Rows.Count > 0 Then
-            Call RemplirC1FG_DS(C1FGHisto, RsAna, 1, 0, 3, New Short(2) {0, 1, 2}, New Char(2) {"D", "T", "T"}, True)
+        If rs.Tables(0).Rows.Count > 0 Then
+            Call RemplirC1FG_DS(C1FGHisto, rs, 1, 0, 3, New Short(2) {0, 1, 2}, New Char(2) {"D", "T", "T"}, True)
         End If
-        RsAna.Dispose()
+        rs.Dispose()
 	End Sub
 	
 	Private Sub TlbBS_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbBS_Button1.Click
