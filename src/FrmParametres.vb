@@ -59,8 +59,6 @@ Friend Class FrmParametres
 	End Sub
 	
 	Private Sub TlbParam_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbParam_Button1.Click
-		Dim Button As System.Windows.Forms.ToolStripItem = eventSender
-		
 		Call Me.Close()
 	End Sub
 End Class
