@@ -140,7 +140,7 @@ Friend Class FrmDArboElem
 				CmdVA1.Visible = True
 				TxtDArbo0.Focus()
 			Case 4 'Supprime le magasin ou l'emplacement
-				If Obj_Res_AlreTor.Dialogue((23), 46, "", "", "", "") Then
+				If Obj_Res_AlreTor.Dialogue(23, 46, "", "", "", "") Then
 					Try
 						If Noeud.Level = 1 Then
 							ExecuteSQL("delete from magasins where idmag=@p0", LblChoix0.Text)

@@ -25,20 +25,20 @@ Friend Class FrmDElem
 				' The key is trimmed and upper-cased before saving, so ValCle below matches the
 				' text the reloaded list will show.
 				TxtDElem48.Text = UCase(Trim(TxtDElem48.Text))
-				Dim utiliser48 As Short
+				Dim utiliser As Short
 				
-				' Only Checked (1) stores 1; Unchecked and Indeterminate both store 0.
-				If chkUtilisable.CheckState = 1 Then
-					utiliser48 = 1
+				' Only Checked stores 1; Unchecked and Indeterminate both store 0.
+				If chkUtilisable.CheckState = CheckState.Checked Then
+					utiliser = 1
 				Else
-					utiliser48 = 0
+					utiliser = 0
 				End If
 				
 				If NumActionEnCours = 0 Then
-					ExecuteSQL("insert into etats values(" & FcStr(TxtDElem48.Text) & "," & FcStr(TxtDElem47.Text) & "," & utiliser48 & _
+					ExecuteSQL("insert into etats values(" & FcStr(TxtDElem48.Text) & "," & FcStr(TxtDElem47.Text) & "," & utiliser & _
 						")")
 				Else
-					ExecuteSQL("update etats set id_etat=" & FcStr(TxtDElem48.Text) & ",des_etat=" & FcStr(TxtDElem47.Text) & ",pretable=" & utiliser48 & " where id_etat=" & FcStr(ValCle))
+					ExecuteSQL("update etats set id_etat=" & FcStr(TxtDElem48.Text) & ",des_etat=" & FcStr(TxtDElem47.Text) & ",pretable=" & utiliser & " where id_etat=" & FcStr(ValCle))
 				End If
 				ValCle = TxtDElem48.Text
 				
@@ -64,7 +64,7 @@ Friend Class FrmDElem
 			Case 3
 				TxtDElem5.Text = UCase(Trim(TxtDElem5.Text))
 				Dim utiliser As Short
-				If ChkActif.CheckState = 1 Then
+				If ChkActif.CheckState = CheckState.Checked Then
 					utiliser = 1
 				Else
 					utiliser = 0
@@ -185,7 +185,7 @@ erreur:
 				TxtDElem48.Text = ""
 				TxtDElem47.Text = ""
 				' A new state starts as usable.
-				chkUtilisable.CheckState = 1
+				chkUtilisable.CheckState = CheckState.Checked
 			Case 1
 				TxtDElem49.Text = ""
 				TxtDElem50.Text = ""
@@ -206,9 +206,9 @@ erreur:
 				TxtDElem47.Text = AfficheStr(oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(1))
 				' Any nonzero flag shows as checked.
 				If oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(2) = 0 Then
-					chkUtilisable.CheckState = 0
+					chkUtilisable.CheckState = CheckState.Unchecked
 				Else
-					chkUtilisable.CheckState = 1
+					chkUtilisable.CheckState = CheckState.Checked
 				End If
 			Case 1
 				TxtDElem49.Text = oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(0)
@@ -223,9 +223,9 @@ erreur:
 				TxtDElem5.Text = oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(0)
 				TxtDElem6.Text = AfficheStr(oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(1))
 				If oDataSetDElem.Tables(0).Rows(iLigneEnCours).Item(2) = 0 Then
-					ChkActif.CheckState = 0
+					ChkActif.CheckState = CheckState.Unchecked
 				Else
-					ChkActif.CheckState = 1
+					ChkActif.CheckState = CheckState.Checked
 				End If
 		End Select
 	End Sub
@@ -248,7 +248,7 @@ erreur:
 			End While
 			AfficheDonnee()
 		Catch excep As Exception
-			Obj_Res_AlreTor.Message((375), excep.Message)
+			Obj_Res_AlreTor.Message(375, excep.Message)
 		End Try
 	End Sub
 
@@ -286,7 +286,7 @@ erreur:
 						ValCle = TxtDElem5.Text
 				End Select
 			Case 4 'Supprime la ligne
-				If Obj_Res_AlreTor.Dialogue((23), 46, "", "", "", "") Then
+				If Obj_Res_AlreTor.Dialogue(23, 46, "", "", "", "") Then
 					Try
 						Select Case NumDElem
 							Case 0
