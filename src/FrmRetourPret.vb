@@ -239,7 +239,7 @@ Friend Class FrmRetourPret
 						End Try
 					End If
 					RemplirLignesPret()
-					C1FGLignes.Row = ((i))
+					C1FGLignes.Row = i
 					C1FGLignes.ShowCell(i, 0)
 				End If
 				FrmRetourLignePret.Dispose()
@@ -253,13 +253,13 @@ Friend Class FrmRetourPret
 	End Sub
 
 	Private Sub TlbLignes_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbLignes_Button1.Click
-		Dim PretsEnCours As DataSet
-		OuvrirDataSet("select nl_pr from lignes_prets where num_pr=" & FcStr(vgNumPret) & " and etat<>2", PretsEnCours)
+		Dim LignesEnCours As DataSet
+		OuvrirDataSet("select nl_pr from lignes_prets where num_pr=" & FcStr(vgNumPret) & " and etat<>2", LignesEnCours)
 		' The loan is closed only when no line has etat<>2, so lines in state 0 also keep it open.
-		If PretsEnCours.Tables(0).Rows.Count = 0 Then
+		If LignesEnCours.Tables(0).Rows.Count = 0 Then
 			ExecuteSQL("update prets set etat=2 where num_pr=" & FcStr(vgNumPret))
 		End If
-		PretsEnCours.Dispose()
+		LignesEnCours.Dispose()
 		Me.Close()
 	End Sub
 
