@@ -2,7 +2,7 @@ Friend Class FrmRetourLignePret
 	Inherits System.Windows.Forms.Form
 
 
-	Private Sub CboEtat_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CboEtatAvant.SelectedIndexChanged
+	Private Sub CboEtatAvant_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CboEtatAvant.SelectedIndexChanged
 		' Index 1 opens FrmDElem; the list is then reloaded and set back to index 0, so that entry
 		' never stays selected.
 		If CboEtatAvant.SelectedIndex = 1 Then
