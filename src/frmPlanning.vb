@@ -16,13 +16,13 @@ Friend Class frmPlanning
 
         '1 - Initialisation - Création des styles
         '***********************************
-        PersoStyle = Me.C1FGPrets.Styles.Add("PersoStyle", 0)
+        PersoStyle = Me.C1FGPrets.Styles.Add("PersoStyle", CellStyleEnum.Normal)
         ' AffichePlanning assigns these styles, so this must run before the first RelirePrets,
         ' which Planning_Load triggers.
         PersoStyle.ForeColor = Color.Red
-        TodayStyle = Me.C1FGPrets.Styles.Add("TodayStyle", 0)
+        TodayStyle = Me.C1FGPrets.Styles.Add("TodayStyle", CellStyleEnum.Normal)
         TodayStyle.BackColor = Color.IndianRed
-        WeekEndStyle = Me.C1FGPrets.Styles.Add("WeekEndStyle", 0)
+        WeekEndStyle = Me.C1FGPrets.Styles.Add("WeekEndStyle", CellStyleEnum.Normal)
         WeekEndStyle.BackColor = Color.LightGray
 
         '2 - Remplissage des combos / listes
@@ -47,7 +47,7 @@ Friend Class frmPlanning
                 Me.C1FGLignes.Visible = True
                 Me.CmdLigne.Text = "<<"
             End If
-            bLignesVisible = Not (bLignesVisible)
+            bLignesVisible = Not bLignesVisible
             ' Re-splits the height between the two grids for the new visibility state.
             Call frmPlanning_Resize(Me, New System.EventArgs())
         End If
@@ -60,7 +60,7 @@ Friend Class frmPlanning
     Private Sub RelirePrets()
         Dim i As Integer
         Dim j As Short
-        Dim strService, strRequetes3 As String
+        Dim strService, strEtat As String
 
         strService = ""
         If Not IsNothing(oDataSetPrets) Then oDataSetPrets.Dispose()
@@ -72,42 +72,42 @@ Friend Class frmPlanning
         ' (prets.etat=0 or prets.etat=2)". With none checked no state condition is added. The
         ' closing bracket comes from the state 3 branch or from the Else below it.
         If Me.ChkEtat0.CheckState = CheckState.Checked Then
-            strRequetes3 = " and (prets.etat=0"
+            strEtat = " and (prets.etat=0"
         Else
-            strRequetes3 = ""
+            strEtat = ""
         End If
 
         If Me.ChkEtat1.CheckState = CheckState.Checked Then
-            If strRequetes3 = "" Then
-                strRequetes3 = " and (prets.etat=1 "
+            If strEtat = "" Then
+                strEtat = " and (prets.etat=1 "
             Else
-                strRequetes3 = strRequetes3 & " or prets.etat=1"
+                strEtat = strEtat & " or prets.etat=1"
             End If
         End If
 
         If Me.ChkEtat2.CheckState = CheckState.Checked Then
-            If strRequetes3 = "" Then
-                strRequetes3 = " and (prets.etat=2 "
+            If strEtat = "" Then
+                strEtat = " and (prets.etat=2 "
             Else
-                strRequetes3 = strRequetes3 & " or prets.etat=2"
+                strEtat = strEtat & " or prets.etat=2"
             End If
         End If
 
         If Me.ChkEtat3.CheckState = CheckState.Checked Then
-            If strRequetes3 = "" Then
-                strRequetes3 = " and (prets.etat=3) "
+            If strEtat = "" Then
+                strEtat = " and (prets.etat=3) "
             Else
-                strRequetes3 = strRequetes3 & " or prets.etat=3)"
+                strEtat = strEtat & " or prets.etat=3)"
             End If
         Else
-            If strRequetes3 <> "" Then strRequetes3 = strRequetes3 & ")"
+            If strEtat <> "" Then strEtat = strEtat & ")"
         End If
 
 
         Dim oDataSet As DataSet
         ' This string is both the tail of the WHERE clause after "dcrea_bs>=" and the cache key.
         ' When no filter has changed since the last read, nothing is requeried or redrawn.
-        Dim strReqPlanning As String = FcDate(1, Me.TxtDate0.Text) & " and dcrea_bs<=" & FcDate(1, Me.TxtDate1.Text) & strService & strRequetes3
+        Dim strReqPlanning As String = FcDate(1, Me.TxtDate0.Text) & " and dcrea_bs<=" & FcDate(1, Me.TxtDate1.Text) & strService & strEtat
         If strReqEnCours = strReqPlanning Then Exit Sub
         strReqEnCours = strReqPlanning
 
@@ -156,7 +156,7 @@ Friend Class frmPlanning
                     ' j holds the last month written, so the month number appears only in the
                     ' first day column and where the month changes. Format gives "3" for March and
                     ' "12" for December.
-                    If DatePart(DateInterval.Month, DateAdd(DateInterval.Day, CDbl(i - 3), vDateMin)) <> j Then
+                    If DatePart(DateInterval.Month, DateAdd(DateInterval.Day, i - 3, vDateMin)) <> j Then
                         j = DatePart(DateInterval.Month, DateAdd(DateInterval.Day, i - 3, vDateMin))
                         Me.C1FGPrets(0, i) = Format(j, "##")
                     End If
@@ -167,7 +167,7 @@ Friend Class frmPlanning
 
                 'On détermine les plages de date
                 OuvrirDataSet("select num_pr,prets.id_empr,prets.etat,id_projet,ddprdem,drprdem,prets.objet,des_elem from prets,emprunteurs where prets.id_empr=emprunteurs.id_empr and dcrea_bs>=" _
-                              & FcDate(1, Me.TxtDate0.Text) & " and dcrea_bs<=" & FcDate(1, Me.TxtDate1.Text) & strService & strRequetes3 & " order by ddprdem,num_pr", oDataSetPrets)
+                              & FcDate(1, Me.TxtDate0.Text) & " and dcrea_bs<=" & FcDate(1, Me.TxtDate1.Text) & strService & strEtat & " order by ddprdem,num_pr", oDataSetPrets)
                 'Boucle sur les prets
                 AffichePlanning()
             Else
