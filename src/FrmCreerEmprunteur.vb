@@ -35,7 +35,7 @@ Public Class FrmCreerEmprunteur
 	
 	Private Sub CmdVA0_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CmdVA0.Click
 		
-		Dim vResSrv As String
+		Dim vService As String
 		Dim vUtilisable As Short
 		Dim vIntExt As Short
 		
@@ -47,9 +47,9 @@ Public Class FrmCreerEmprunteur
 		Try
 			
 			If CboService.SelectedIndex = 0 Then
-				vResSrv = "Null"
+				vService = "Null"
 			Else
-				vResSrv = FcStr(CboService.Text)
+				vService = FcStr(CboService.Text)
 			End If
 			
 			If ChkUtilisable.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -64,7 +64,7 @@ Public Class FrmCreerEmprunteur
 				vIntExt = 1
 			End If
 			
-			ExecuteSQL("insert into emprunteurs values(" & vEmprunteur & "," & vResSrv & "," & FcStr(TxtEmpr1.Text) & "," & FcStr(TxtEmpr3.Text) & "," & vUtilisable & "," & FcStr(TxtEmpr4.Text) & "," & FcStr(TxtEmpr9.Text) & "," & FcStr(TxtEmpr5.Text) & "," & FcStr(TxtEmpr6.Text) & "," & FcStr(TxtEmpr7.Text) & ",0," & vIntExt & "," & FcStr(TxtEmpr8.Text) & ")")
+			ExecuteSQL("insert into emprunteurs values(" & vEmprunteur & "," & vService & "," & FcStr(TxtEmpr1.Text) & "," & FcStr(TxtEmpr3.Text) & "," & vUtilisable & "," & FcStr(TxtEmpr4.Text) & "," & FcStr(TxtEmpr9.Text) & "," & FcStr(TxtEmpr5.Text) & "," & FcStr(TxtEmpr6.Text) & "," & FcStr(TxtEmpr7.Text) & ",0," & vIntExt & "," & FcStr(TxtEmpr8.Text) & ")")
 			vgIdElem = TxtEmpr0.Text
 			
 			ValidDialogue = True
