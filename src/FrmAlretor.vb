@@ -36,12 +36,12 @@ Friend Class FrmAlretor
 		EmprunteursFrm.Show()
 	End Sub
 
-	Private Sub TlbPrincipal_Parametres(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Parametres.Click
+	Private Sub TlbPrincipal_Parametres_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Parametres.Click
 		Dim MonForm As New FrmParametres()
 		MonForm.ShowDialog()
 	End Sub
 
-	Private Sub TlbPrincipal_Quitter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Quitter.Click
+	Private Sub TlbPrincipal_Quitter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbPrincipal_Quitter.Click
 		Me.Close()
 	End Sub
 End Class
