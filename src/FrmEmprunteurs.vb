@@ -380,7 +380,7 @@ Friend Class FrmEmprunteurs
 	Private Sub CmdVA0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdVA0.Click
         On Error GoTo L1
         Dim ValeurIdService As String
-        Dim i As Short
+        Dim iUtilisable As Short
         Dim NumLigne As Short
 
         ' The dataset is released before saving. Both the success path and the error paths reload
@@ -402,9 +402,9 @@ Friend Class FrmEmprunteurs
 
         'Utilisable
 		If ChkUtilisable.CheckState = System.Windows.Forms.CheckState.Checked Then
-            i = 1
+            iUtilisable = 1
         Else
-            i = 0
+            iUtilisable = 0
         End If
 
         'Interne ou externe
@@ -427,7 +427,7 @@ Friend Class FrmEmprunteurs
 
             On Error GoTo L0
 
-            ExecuteSQL("update emprunteurs set id_empr=" & vIdEmpr & ",id_service=" & ValeurIdService & ",ref_compta=" & FcStr(TxtEmpr4.Text) & ",des_elem=" & FcStr(TxtEmpr1.Text) & ",comm=" & FcStr(TxtEmpr3.Text) & ",utilisable=" & i & ",numtel=" & FcStr(TxtEmpr5.Text) & ",numport=" & FcStr(TxtEmpr6.Text) & ",email=" & FcStr(TxtEmpr7.Text) & ",f_image=" & FcStr(TxtEmpr9.Text) & ",nom_resp=" & FcStr(TxtEmpr8.Text) & ",int_ext=" & iIntExt & " where id_empr=" & idEmpr)
+            ExecuteSQL("update emprunteurs set id_empr=" & vIdEmpr & ",id_service=" & ValeurIdService & ",ref_compta=" & FcStr(TxtEmpr4.Text) & ",des_elem=" & FcStr(TxtEmpr1.Text) & ",comm=" & FcStr(TxtEmpr3.Text) & ",utilisable=" & iUtilisable & ",numtel=" & FcStr(TxtEmpr5.Text) & ",numport=" & FcStr(TxtEmpr6.Text) & ",email=" & FcStr(TxtEmpr7.Text) & ",f_image=" & FcStr(TxtEmpr9.Text) & ",nom_resp=" & FcStr(TxtEmpr8.Text) & ",int_ext=" & iIntExt & " where id_empr=" & idEmpr)
 
             ExecuteSQL("update mvts_pieces set element=" & vIdEmpr & " where element=" & idEmpr)
 
@@ -448,7 +448,7 @@ Friend Class FrmEmprunteurs
             ' des_elem, comm, utilisable, ref_compta, f_image, numtel, numport, email, column 10
             ' (always 0 here), int_ext, nom_resp. AfficheSelection reads the row back by these
             ' same indices.
-            ExecuteSQL("insert into emprunteurs values(" & vIdEmpr & "," & ValeurIdService & "," & FcStr(TxtEmpr1.Text) & "," & FcStr(TxtEmpr3.Text) & "," & i & "," & FcStr(TxtEmpr4.Text) & "," & FcStr(TxtEmpr9.Text) & "," & FcStr(TxtEmpr5.Text) & "," & FcStr(TxtEmpr6.Text) & "," & FcStr(TxtEmpr7.Text) & ",0," & iIntExt & "," & FcStr(TxtEmpr8.Text) & ")")
+            ExecuteSQL("insert into emprunteurs values(" & vIdEmpr & "," & ValeurIdService & "," & FcStr(TxtEmpr1.Text) & "," & FcStr(TxtEmpr3.Text) & "," & iUtilisable & "," & FcStr(TxtEmpr4.Text) & "," & FcStr(TxtEmpr9.Text) & "," & FcStr(TxtEmpr5.Text) & "," & FcStr(TxtEmpr6.Text) & "," & FcStr(TxtEmpr7.Text) & ",0," & iIntExt & "," & FcStr(TxtEmpr8.Text) & ")")
 
             ' For the first borrower, the row is appended and the toolbar items that need a
             ' selection are enabled.
@@ -474,7 +474,7 @@ Friend Class FrmEmprunteurs
 
 		' Row style follows the utilisable value just saved.
 		Dim crgActivite As C1.Win.C1FlexGrid.CellRange = C1FGDesti.GetCellRange(C1FGDesti.Row, 0, C1FGDesti.Row, 2)
-		If i = 0 Then
+		If iUtilisable = 0 Then
 			crgActivite.Style = inutileStyle
 		Else
 			crgActivite.Style = C1FGDesti.Styles.Item(C1.Win.C1FlexGrid.CellStyleEnum.Normal)
