@@ -31,7 +31,7 @@ Friend Class FrmChercheEmprunteur
     End Sub
 
     Private Sub RemplirGrilleEmpr()
-        Dim Rst1 As DataSet = Nothing
+        Dim Rst As DataSet = Nothing
         Dim varWhere As String = ""
         Dim varOptionsSup As String = ""
 
@@ -66,10 +66,10 @@ Friend Class FrmChercheEmprunteur
         If varOptionsSup <> "" Then If varWhere = "" Then varWhere = "where " & varOptionsSup Else varWhere = varWhere & " and " & varOptionsSup
         If ChoixPret And Not vgInutilisableOK Then varWhere = If(varWhere = "", "where ", varWhere & " and ") & "utilisable=1"
 
-        OuvrirDataSet("select id_empr,des_elem,id_service,nom_resp from emprunteurs " & varWhere & " order by id_empr", Rst1)
+        OuvrirDataSet("select id_empr,des_elem,id_service,nom_resp from emprunteurs " & varWhere & " order by id_empr", Rst)
 
-        RemplirC1FG_DS(C1FGDesti, Rst1, 1, 0, 4, {0, 1, 2, 3}, {"T"c, "T"c, "T"c, "T"c}, True)
-        Rst1.Dispose()
+        RemplirC1FG_DS(C1FGDesti, Rst, 1, 0, 4, {0, 1, 2, 3}, {"T"c, "T"c, "T"c, "T"c}, True)
+        Rst.Dispose()
     End Sub
 
     Private Sub CmdVa0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdVA0.Click

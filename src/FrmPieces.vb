@@ -788,8 +788,8 @@ Sortie:
         If CboFamille.SelectedIndex = 1 Then
             NumDElem = 2
 
-            Dim frmD1 = New FrmDElem()
-            frmD1.ShowDialog()
+            Dim frmD = New FrmDElem()
+            frmD.ShowDialog()
 
             RemplirCbo("fpieces", "id_fp", "", CboFamille, True, False, True)
             RemplirCbo("fpieces", "id_fp", "", CboFiltreFamille, False, True, False)
