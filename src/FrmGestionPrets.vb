@@ -369,15 +369,15 @@ Partial Friend Class FrmGestionPrets
     ''' Lines in state 1 have been released and not yet recorded as back. When there are any,
     ''' FrmResteARentrer must confirm through RetourValide before the loan is closed.
     ''' </summary>
-    Private Sub SolderPret(ByVal strElem As String, ByVal stNumPret As String)
+    Private Sub SolderPret(ByVal strElem As String, ByVal strNumPret As String)
         Dim rs As DataSet
         Dim i As Integer
         Dim objsolder As FrmResteARentrer
 
-        OuvrirDataSet("select id_piece,id_etat from lignes_prets where num_pr=" & FcStr(stNumPret) & " and etat=1", rs)
+        OuvrirDataSet("select id_piece,id_etat from lignes_prets where num_pr=" & FcStr(strNumPret) & " and etat=1", rs)
         If rs.Tables(0).Rows.Count > 0 Then
             objsolder = New FrmResteARentrer
-            objsolder.TxtAdrBS0.Text = stNumPret
+            objsolder.TxtAdrBS0.Text = strNumPret
             objsolder.TxtAdrBS1.Text = strElem
             objsolder.ShowDialog()
             If RetourValide = True Then
@@ -387,7 +387,7 @@ Partial Friend Class FrmGestionPrets
                 Try
                     For i = 0 To rs.Tables(0).Rows.Count - 1
                         ExecuteSQL("update pieces set etatsys=-1 where id_piece=" & FcStr(rs.Tables(0).Rows(i).Item(0)))
-                        ExecuteSQL("insert into mvts_pieces values(" & FcStr(rs.Tables(0).Rows(i).Item(0)) & "," & FcStr(LireChaine(102)) & "," & FcDate(2, Now) & ",0," & FcStr(strElem) & "," & FcStr(stNumPret) & ",20," & FcStr(rs.Tables(0).Rows(i).Item(1)) & ",null,null)")
+                        ExecuteSQL("insert into mvts_pieces values(" & FcStr(rs.Tables(0).Rows(i).Item(0)) & "," & FcStr(LireChaine(102)) & "," & FcDate(2, Now) & ",0," & FcStr(strElem) & "," & FcStr(strNumPret) & ",20," & FcStr(rs.Tables(0).Rows(i).Item(1)) & ",null,null)")
                     Next i
                     vgTransaction.Commit()
                 Catch
@@ -403,8 +403,8 @@ Partial Friend Class FrmGestionPrets
         ' Closing sets the loan and every one of its lines to state 3, whatever state the lines
         ' had.
         If RetourValide = True Then
-            ExecuteSQL("update prets set etat=3 where num_pr=" & FcStr(stNumPret))
-            ExecuteSQL("update lignes_prets set etat=3 where num_pr=" & FcStr(stNumPret))
+            ExecuteSQL("update prets set etat=3 where num_pr=" & FcStr(strNumPret))
+            ExecuteSQL("update lignes_prets set etat=3 where num_pr=" & FcStr(strNumPret))
         End If
         rs.Dispose()
     End Sub
