@@ -372,7 +372,7 @@ Erreur:
         Dim RecEmpr As DataSet
         Dim NbPret As Integer = 0
         Dim NbRetard As Integer = 0
-        Dim TabCount As Integer
+        Dim Ix As Integer
         Me.TxtSortie0.Text = Trim(UCase(Me.TxtSortie0.Text))
         Me.CmdVA0.Enabled = False
         If Me.TxtSortie0.Text <> "" Then
@@ -404,11 +404,11 @@ Erreur:
                     ' before today. Example: 3 open loans with one due yesterday show "3 … (1 …"
                     ' in red; with no late loan the text is blue.
                     NbPret = RecEmpr.Tables(0).Rows.Count
-                    For TabCount = 0 To RecEmpr.Tables(0).Rows.Count - 1
-                        If RecEmpr.Tables(0).Rows(TabCount).Item(0) < Today Then
+                    For Ix = 0 To RecEmpr.Tables(0).Rows.Count - 1
+                        If RecEmpr.Tables(0).Rows(Ix).Item(0) < Today Then
                             NbRetard = NbRetard + 1
                         End If
-                    Next TabCount
+                    Next Ix
                     RecEmpr.Dispose()
                     If NbPret > 0 Then
                         Me.LblMess.Text = CStr(NbPret) & " " & LireChaine(323) & " (" & CStr(NbRetard) & " " & LireChaine(324)
